@@ -5,6 +5,40 @@ namespace SolsaDex {
     
     internal sealed partial class _DUCCDiagramEvents_EventProvider : _DUCCDiagramEvents_Event, System.IDisposable {
 
+        public void add_DoShowFillDlg(_DUCCDiagramEvents_DoShowFillDlgEventHandler handler)
+        {
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                // A null connection point means no sink is registered, either never or since the
+                // last removal. Init must leave both m_ConnectionPoint and m_aEventSinkHelpers
+                // non-null, because the lines below use both without checks.
+                if ((this.m_ConnectionPoint == null))
+                {
+                    this.Init();
+                }
+                SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = new SolsaDex._DUCCDiagramEvents_SinkHelper();
+                int cookie = 0;
+                // If Advise throws, the sink is not yet in the list, so nothing needs to be
+                // undone.
+                this.m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                // The cookie is stored on the sink so the matching remove_ can hand it back to
+                // Unadvise.
+                sinkHelper.m_dwCookie = cookie;
+                // Only the field for this event is set here, and remove_DoShowFillDlg finds the
+                // sink by this field alone.
+                sinkHelper.m_DoShowFillDlgDelegate = handler;
+                // The sink is appended only after Advise succeeded, so every listed sink holds a
+                // cookie from the current connection point.
+                this.m_aEventSinkHelpers.Add(sinkHelper);
+            }
+            finally
+            {
+                // Exit runs in finally, so the lock is released even when Init or Advise throws.
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+
         /// <summary>
         /// Each subscription on this provider owns one sink helper and one connection-point cookie,
         /// kept in m_aEventSinkHelpers. The connection point is held only while at least one sink

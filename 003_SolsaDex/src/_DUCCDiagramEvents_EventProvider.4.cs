@@ -682,8 +682,43 @@ namespace SolsaDex
 		{
 			// This runs the same cleanup as the finalizer. Finalization is then suppressed so that
 			// the cleanup does not run a second time when the object is collected.
-			Finalize();	// Cleanup
+			Cleanup();
 			System.GC.SuppressFinalize(this);
+		}
+
+		/// <summary>
+		///	Finalizer: the same cleanup, for a provider that was never disposed.
+		/// </summary>
+		~_DUCCDiagramEvents_EventProvider()
+		{
+			Cleanup();
+		}
+
+		/// <summary>
+		///	Unadvises every sink and releases the connection point. It runs from the finalizer too,
+		///	so it swallows what the control throws.
+		/// </summary>
+		private void Cleanup()
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (m_ConnectionPoint != null)
+				{
+					foreach (_DUCCDiagramEvents_SinkHelper sinkHelper in m_aEventSinkHelpers)
+						m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+					Marshal.ReleaseComObject(m_ConnectionPoint);
+				}
+			}
+			catch (Exception)
+			{
+			}
+			finally
+			{
+				m_ConnectionPoint = null;
+				m_aEventSinkHelpers = null;
+				Monitor.Exit(this);
+			}
 		}
 	}
 }

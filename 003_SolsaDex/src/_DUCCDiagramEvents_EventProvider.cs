@@ -1158,5 +1158,42 @@ namespace SolsaDex {
                 System.Threading.Monitor.Exit(this);
             }
         }
+
+        public void remove_OnSwitchOpen(_DUCCDiagramEvents_OnSwitchOpenEventHandler a)
+        {
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+				if (m_aEventSinkHelpers != null)
+				{
+					int al=m_aEventSinkHelpers.Count;
+					int i=0;
+					if (0<al)
+					{
+						do
+						{
+							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							if (s.m_OnSwitchOpenDelegate != null && ((s.m_OnSwitchOpenDelegate.Equals(a))==true))
+							{
+								m_aEventSinkHelpers.RemoveAt(i);
+								m_ConnectionPoint.Unadvise(s.m_dwCookie);
+								if (al>1) break;
+								Marshal.ReleaseComObject(m_ConnectionPoint);
+								m_ConnectionPoint=null;
+								m_aEventSinkHelpers=null;
+								break;
+							}
+							i++;
+						}
+						while (i<al);
+					}
+				}
+
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
     }
 }
