@@ -4,7 +4,7 @@
 // wrappers' multicasters and SolsaDex's event provider can advise on it. Every answer is computed
 // from the calls it got. The control's own dialogs are not rebuilt: such a call raises the event of
 // that name, where the event interface has one, and changes nothing else. App.config registers
-// this class under the wrapper's CLSID.
+// this class under the wrapper's CLSID. DrawControl.cs adds the other version's interface.
 using System;
 using System.Collections.Generic;
 using System.Drawing;
@@ -40,6 +40,7 @@ namespace DiagramStub
         public DiagramControl()
         {
             connectionPoints.Add(new ConnectionPoint(this, typeof(SolsaDex._DUCCDiagramEvents)));
+            connectionPoints.Add(new ConnectionPoint(this, typeof(GarsaRex._DUCCDrawEvents)));
             BackColor = Color.White;
             DoubleBuffered = true;
         }
@@ -222,14 +223,14 @@ namespace DiagramStub
             SetProp(shape, nPropID, string.Format("#{0:X2}{1:X2}{2:X2}", c.R, c.G, c.B));
         }
 
-        void SetProp(int shape, int propId, string value, [CallerMemberName] string name = null)
+        void SetProp(int shape, object propId, string value, [CallerMemberName] string name = null)
         {
             Run(() =>
             {
                 Item item = Model.Find(shape);
                 if (item == null) return;
                 Change();
-                item.Props[propId] = value;
+                item.Props[propId.ToString()] = value;
             }, name);
         }
 
@@ -570,9 +571,13 @@ namespace DiagramStub
             zoomRectStart = e.Location;
         }
 
+        /// <summary>A right-click raises the context click of the shape or background under it; a drag in zoom-rectangle mode zooms.</summary>
         protected override void OnMouseUp(MouseEventArgs e)
         {
             base.OnMouseUp(e);
+            var at = new Point(e.X * 100 / Zoom, e.Y * 100 / Zoom);
+            if (e.Button == MouseButtons.Right && Model.Items.Any(i => i.IsShape && i.Bounds.Contains(at))) Raise("OnContextClickShape");
+            else if (e.Button == MouseButtons.Right) Raise("OnContextClickBackground", at.X, at.Y);
             if (!zoomRectMode) return;
             zoomRectMode = false;
             float scale = 100f / Zoom;

@@ -26,7 +26,7 @@ namespace DiagramStub
         public bool FlipV;
         public string Caption = "";
         public List<Point> Points = new List<Point>();
-        public SortedDictionary<int, string> Props = new SortedDictionary<int, string>();
+        public SortedDictionary<string, string> Props = new SortedDictionary<string, string>();
 
         public bool IsShape { get { return Kind != "port" && Kind != "link"; } }
 
@@ -39,7 +39,7 @@ namespace DiagramStub
                 Bounds.X.ToString(Inv), Bounds.Y.ToString(Inv), Bounds.Width.ToString(Inv), Bounds.Height.ToString(Inv),
                 ScaleX.ToString("R", Inv), ScaleY.ToString("R", Inv), Angle.ToString(Inv), FlipH ? "1" : "0", FlipV ? "1" : "0",
                 string.Join(";", Points.Select(p => p.X.ToString(Inv) + "," + p.Y.ToString(Inv))),
-                string.Join("\u001f", Props.Select(p => p.Key.ToString(Inv) + "=" + Escape(p.Value))),
+                string.Join("\u001f", Props.Select(p => Escape(p.Key) + "=" + Escape(p.Value))),
                 Escape(Caption) });
         }
 
@@ -61,7 +61,7 @@ namespace DiagramStub
             foreach (string p in f[15].Split(new[] { '\u001f' }, StringSplitOptions.RemoveEmptyEntries))
             {
                 int eq = p.IndexOf('=');
-                item.Props[int.Parse(p.Substring(0, eq), Inv)] = Unescape(p.Substring(eq + 1));
+                item.Props[Unescape(p.Substring(0, eq))] = Unescape(p.Substring(eq + 1));
             }
             return item;
         }
@@ -87,7 +87,7 @@ namespace DiagramStub
         {
             var copy = (Item)MemberwiseClone();
             copy.Points = new List<Point>(Points);
-            copy.Props = new SortedDictionary<int, string>(Props);
+            copy.Props = new SortedDictionary<string, string>(Props);
             return copy;
         }
     }

@@ -10,18 +10,25 @@ namespace CSharpTests
     /// <summary>AxRENTATODiagram hosted on a form, with the stand-in App.config registers for its CLSID.</summary>
     public class AxRENTATODiagramTests
     {
+        /// <summary>A wrapper as the designer sets one up, on a form that is then shown.</summary>
+        public static T Host<T>(Form form) where T : AxHost, new()
+        {
+            var draw = new T();
+            ((ISupportInitialize)draw).BeginInit();
+            draw.Dock = DockStyle.Fill;
+            form.Controls.Add(draw);
+            ((ISupportInitialize)draw).EndInit();
+            form.Show();
+            Application.DoEvents();
+            return draw;
+        }
+
         [Fact]
         public void HostedWrapperForwardsCallsAndRaisesEvents()
         {
             using (var form = new Form())
             {
-                var draw = new AxRENTATODiagram();
-                ((ISupportInitialize)draw).BeginInit();
-                draw.Dock = DockStyle.Fill;
-                form.Controls.Add(draw);
-                ((ISupportInitialize)draw).EndInit();
-                form.Show();
-                Application.DoEvents();
+                var draw = Host<AxRENTATODiagram>(form);
                 DiagramControl control = form.Controls.OfType<DiagramControl>().Single();
 
                 int rect = draw.AddRectShape(20, 20, 120, 120, "my rect");

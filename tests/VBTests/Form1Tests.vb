@@ -58,10 +58,10 @@ Public Class Form1Tests
         Assert.Equal({ports(1).Id, ports(3).Id}, {links(1).From, links(1).To})
         Assert.Equal(New Point(120, 140), control.Model.PortPoint(ports(0)))
         Assert.Equal(New Point(270, 400), control.Model.PortPoint(ports(3)))
-        Assert.Equal("#FF0000", links(0).Props(1024))
-        Assert.Equal("Test link", links(0).Props(1001))
-        Assert.Equal("3", links(1).Props(1023))
-        Assert.Equal("4", links(1).Props(1401))
+        Assert.Equal("#FF0000", links(0).Props("1024"))
+        Assert.Equal("Test link", links(0).Props("1001"))
+        Assert.Equal("3", links(1).Props("1023"))
+        Assert.Equal("4", links(1).Props("1401"))
     End Sub
 
     <Fact>
