@@ -168,7 +168,7 @@ namespace DiagramStub
 
         public int AddShapeByType(int nType, int xLeft, int yTop, int xRight, int yBottom, string lpszFileName)
         {
-            return Run(() => AddShape(new Item { Kind = "type" + nType, Bounds = Rectangle.FromLTRB(xLeft, yTop, xRight, yBottom), Caption = lpszFileName }));
+            return Run(() => AddShape(new Item { Kind = "type" + nType, Bounds = Rectangle.FromLTRB(xLeft, yTop, xRight, yBottom), Props = { { "file", lpszFileName } } }));
         }
 
         public int AddSimplePathShape(int xStart, int yStart, int xEnd, int yEnd, short nType)
@@ -353,11 +353,11 @@ namespace DiagramStub
             }
         }
 
-        public void DoSizeWidth() { Run(() => Resize(true, false)); }
-        public void DoSizeHeight() { Run(() => Resize(false, true)); }
-        public void DoSizeAll() { Run(() => Resize(true, true)); }
+        public void DoSizeWidth() { Run(() => SizeLikeFirst(true, false)); }
+        public void DoSizeHeight() { Run(() => SizeLikeFirst(false, true)); }
+        public void DoSizeAll() { Run(() => SizeLikeFirst(true, true)); }
 
-        void Resize(bool width, bool height)
+        void SizeLikeFirst(bool width, bool height)
         {
             List<Item> items = Model.Selected.ToList();
             if (items.Count < 2) return;

@@ -46,7 +46,7 @@ namespace DiagramStub
 
         double Number(int shape, string key) { string v = Value(shape, key); return v == null ? 0 : double.Parse(v, CultureInfo.InvariantCulture); }
 
-        static string Text(double value) { return value.ToString("R", CultureInfo.InvariantCulture); }
+        static string Invariant(double value) { return value.ToString("R", CultureInfo.InvariantCulture); }
 
         // ---- document, pages, files ----
 
@@ -210,9 +210,9 @@ namespace DiagramStub
         public bool GetShapeShowLabelAtFirst(int shape) { return Run(() => Value(shape, "labelAtFirst") == true.ToString()); }
         public void SetShapeShowLabelAtFirst(int shape, bool bShow) { Edit(shape, item => item.Props["labelAtFirst"] = bShow.ToString()); }
         public double GetGaugeCurrentValue(int shape) { return Run(() => Number(shape, "gauge")); }
-        public void SetGaugeCurrentValue(int shape, double dValue) { Edit(shape, item => item.Props["gauge"] = Text(dValue)); }
+        public void SetGaugeCurrentValue(int shape, double dValue) { Edit(shape, item => item.Props["gauge"] = Invariant(dValue)); }
         public double GetCurrentValue(int shape) { return Run(() => Number(shape, "value")); }
-        public void SetCurrentValue(int shape, double dValue) { Edit(shape, item => item.Props["value"] = Text(dValue)); }
+        public void SetCurrentValue(int shape, double dValue) { Edit(shape, item => item.Props["value"] = Invariant(dValue)); }
         public int GetShapeID(int shape) { return Run(() => (int)Number(shape, "id")); }
         public void SetShapeID(int shape, int ID) { Edit(shape, item => item.Props["id"] = ID.ToString()); }
         public int FindShapeByID(int nId) { return Run(() => Model.Items.FirstOrDefault(i => Value(i.Id, "id") == nId.ToString())?.Id ?? 0); }
