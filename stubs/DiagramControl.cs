@@ -57,6 +57,18 @@ namespace DiagramStub
             Invalidate();
         }
 
+        /// <summary>Runs a change to one shape; an unknown shape changes nothing.</summary>
+        void Edit(int shape, Action<Item> change, [CallerMemberName] string name = null)
+        {
+            Run(() =>
+            {
+                Item item = Model.Find(shape);
+                if (item == null) return;
+                Change();
+                change(item);
+            }, name);
+        }
+
         T Run<T>(Func<T> work, [CallerMemberName] string name = null)
         {
             T result = default(T);
@@ -225,13 +237,7 @@ namespace DiagramStub
 
         void SetProp(int shape, object propId, string value, [CallerMemberName] string name = null)
         {
-            Run(() =>
-            {
-                Item item = Model.Find(shape);
-                if (item == null) return;
-                Change();
-                item.Props[propId.ToString()] = value;
-            }, name);
+            Edit(shape, item => item.Props[propId.ToString()] = value, name);
         }
 
         // ---- edit ----
@@ -408,13 +414,7 @@ namespace DiagramStub
         public void DoCmdNudgetop() { Run(() => Nudge(0, -1)); }
         public void DoCmdNudgebottom() { Run(() => Nudge(0, 1)); }
 
-        void Nudge(int dx, int dy)
-        {
-            List<Item> items = Model.Selected.ToList();
-            if (items.Count == 0) return;
-            Change();
-            foreach (Item item in items) Model.Move(item, dx, dy);
-        }
+        void Nudge(int dx, int dy) { Transform(item => Model.Move(item, dx, dy)); }
 
         // ---- view ----
 
@@ -488,12 +488,17 @@ namespace DiagramStub
         {
             using (var dialog = new OpenFileDialog { Filter = filter })
             {
-                if (ShowFileDialog(dialog) != DialogResult.OK) return;
-                string text = System.IO.File.ReadAllText(dialog.FileName);
-                Model.Reset();
-                Model.Load(text);
-                Raise("DoReadData");
+                if (ShowFileDialog(dialog) == DialogResult.OK) ReadFile(dialog.FileName);
             }
+        }
+
+        /// <summary>Replaces the document with the file's model.</summary>
+        void ReadFile(string file)
+        {
+            string text = System.IO.File.ReadAllText(file);
+            Model.Reset();
+            Model.Load(text);
+            Raise("DoReadData");
         }
 
         void SaveAs(string filter)
@@ -513,16 +518,21 @@ namespace DiagramStub
             {
                 using (var dialog = new SaveFileDialog { Filter = "PNG image (*.png)|*.png" })
                 {
-                    if (ShowFileDialog(dialog) != DialogResult.OK) return;
-                    using (var image = new Bitmap(Model.CanvasWidth, Model.CanvasHeight))
-                    using (Graphics g = Graphics.FromImage(image))
-                    {
-                        g.Clear(Color.White);
-                        Draw(g);
-                        image.Save(dialog.FileName, System.Drawing.Imaging.ImageFormat.Png);
-                    }
+                    if (ShowFileDialog(dialog) == DialogResult.OK) SaveImage(dialog.FileName, System.Drawing.Imaging.ImageFormat.Png);
                 }
             });
+        }
+
+        /// <summary>Draws the whole canvas at 100% on white and saves it in the format given.</summary>
+        void SaveImage(string file, System.Drawing.Imaging.ImageFormat format)
+        {
+            using (var image = new Bitmap(Model.CanvasWidth, Model.CanvasHeight))
+            using (Graphics g = Graphics.FromImage(image))
+            {
+                g.Clear(Color.White);
+                Draw(g);
+                image.Save(file, format);
+            }
         }
 
         // ---- drawing and the mouse ----

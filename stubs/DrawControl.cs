@@ -26,21 +26,9 @@ namespace DiagramStub
         int focusShape;
 
         T Option<T>(string name) { object value; return Options.TryGetValue(name, out value) ? (T)value : default(T); }
-        void SetOption(string name, object value) { Run(() => Options[name] = value, name); }
+        void SetOption(string option, object value, [System.Runtime.CompilerServices.CallerMemberName] string name = null) { Run(() => Options[option] = value, name); }
 
         Item Shape(int shape) { return Model.Find(shape); }
-
-        /// <summary>Runs a change to one shape's values; an unknown shape changes nothing.</summary>
-        void Edit(int shape, Action<Item> change, [System.Runtime.CompilerServices.CallerMemberName] string name = null)
-        {
-            Run(() =>
-            {
-                Item item = Shape(shape);
-                if (item == null) return;
-                Change();
-                change(item);
-            }, name);
-        }
 
         string Value(int shape, string key) { string v = null; Shape(shape)?.Props.TryGetValue(key, out v); return v; }
 
@@ -74,7 +62,7 @@ namespace DiagramStub
 
         bool Read(string file)
         {
-            return TryFile(() => { string text = File.ReadAllText(file); Model.Reset(); Model.Load(text); Raise("DoReadData"); });
+            return TryFile(() => ReadFile(file));
         }
 
         public bool SaveDocument(string lpszFileName) { return Run(() => TryFile(() => { Model.SaveFile(lpszFileName); Raise("DoWriteData"); })); }
@@ -101,19 +89,10 @@ namespace DiagramStub
             });
         }
 
-        /// <summary>Saves the whole canvas at 100% as an image of the file's type.</summary>
+        /// <summary>Saves the whole canvas at 100% as a PNG or, for other file names, a BMP image.</summary>
         public bool ExportToBitmapFile(string lpszFile)
         {
-            return Run(() => TryFile(() =>
-            {
-                using (var image = new Bitmap(Model.CanvasWidth, Model.CanvasHeight))
-                using (Graphics g = Graphics.FromImage(image))
-                {
-                    g.Clear(Color.White);
-                    Draw(g);
-                    image.Save(lpszFile, Path.GetExtension(lpszFile).ToLowerInvariant() == ".png" ? System.Drawing.Imaging.ImageFormat.Png : System.Drawing.Imaging.ImageFormat.Bmp);
-                }
-            }));
+            return Run(() => TryFile(() => SaveImage(lpszFile, Path.GetExtension(lpszFile).ToLowerInvariant() == ".png" ? System.Drawing.Imaging.ImageFormat.Png : System.Drawing.Imaging.ImageFormat.Bmp)));
         }
 
         /// <summary>Blobs stand for global memory handles: the model's text after lReservedBytes zero bytes.</summary>
@@ -198,10 +177,11 @@ namespace DiagramStub
 
         public string GetCurrentText(int shape) { return Run(() => Shape(shape)?.Caption ?? ""); }
         public void SetCurrentText(int shape, string sText) { Edit(shape, item => item.Caption = sText); }
-        public bool IsEFormShape(int shape) { return Run(() => Shape(shape)?.Kind.StartsWith("type") == true); }
-        public int GetEFormFocusShape() { return Run(() => IsEFormShape(focusShape) ? focusShape : 0); }
+        bool IsEForm(int shape) { return Shape(shape)?.Kind.StartsWith("type") == true; }
+        public bool IsEFormShape(int shape) { return Run(() => IsEForm(shape)); }
+        public int GetEFormFocusShape() { return Run(() => IsEForm(focusShape) ? focusShape : 0); }
         public void SetFocusOnShape(int shape) { Run(() => focusShape = shape); }
-        public string GetRunTimeInputText() { return Run(() => IsEFormShape(focusShape) ? Shape(focusShape).Caption : ""); }
+        public string GetRunTimeInputText() { return Run(() => IsEForm(focusShape) ? Shape(focusShape).Caption : ""); }
         public void UpdateControl(int shape) { Run(() => { Item item = Shape(shape); if (item != null) Invalidate(item.Bounds); }); }
         public void SetShapeBackImage(int shape, string lpszFile) { Edit(shape, item => item.Props["image"] = lpszFile); }
         public void SetNeedForDB(int shape, bool bWith) { Edit(shape, item => item.Props["db"] = bWith.ToString()); }
@@ -301,7 +281,7 @@ namespace DiagramStub
         public GarsaRex.TXDGroupShape ConvertToGroup(int shape) { return Run(() => Shape(shape)?.Kind == "group" ? new ShapeRef(shape) : null); }
         public GarsaRex.XDLinkShape ConvertToLink(int shape) { return Run(() => Shape(shape)?.Kind == "link" ? new ShapeRef(shape) : null); }
         public GarsaRex.TXDPortShape ConvertToPortShape(int shape) { return Run(() => Shape(shape)?.Kind == "port" ? new ShapeRef(shape) : null); }
-        public GarsaRex.TXDEFormShape ConvertToEFormShape(int shape) { return Run(() => IsEFormShape(shape) ? new ShapeRef(shape) : null); }
+        public GarsaRex.TXDEFormShape ConvertToEFormShape(int shape) { return Run(() => IsEForm(shape) ? new ShapeRef(shape) : null); }
         public GarsaRex.TXDPortsShape ConvertToPortsShape(int shape) { return Run(() => Model.Items.Any(i => i.Kind == "port" && i.Owner == shape) ? new ShapeRef(shape) : null); }
 
         public class ShapeRef : GarsaRex.shape, GarsaRex.TXDGroupShape, GarsaRex.XDLinkShape, GarsaRex.TXDPortShape, GarsaRex.TXDEFormShape, GarsaRex.TXDPortsShape
