@@ -1,1009 +1,1006 @@
+#pragma warning disable 1591
+
 namespace AxSolsaDex {
     
-    public partial class AxRENTATODiagram {
-        
-        public virtual void OnNewFile() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("OnNewFile", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.OnNewFile();
-        }
-        
-        public virtual void ShowOpenFileDialog() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ShowOpenFileDialog", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ShowOpenFileDialog();
-        }
-        
-        public virtual void ShowTemplateOpenDialog() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ShowTemplateOpenDialog", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ShowTemplateOpenDialog();
-        }
-        
-        public virtual void ShowSaveFileDialog() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ShowSaveFileDialog", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ShowSaveFileDialog();
-        }
-        
-        public virtual void ShowSaveTemplateDialog() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ShowSaveTemplateDialog", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ShowSaveTemplateDialog();
-        }
-        
-        public virtual void Export() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Export", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.Export();
-        }
-        
-        public virtual void DoShowHeaderAndFooterDlg() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoShowHeaderAndFooterDlg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoShowHeaderAndFooterDlg();
-        }
-        
-        public virtual void DoPageSetup() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoPageSetup", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoPageSetup();
-        }
-        
-        public virtual void DoVCPrintPreview() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoVCPrintPreview", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoVCPrintPreview();
-        }
-        
-        public virtual void PrintDraw() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("PrintDraw", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.PrintDraw();
-        }
-        
-        public virtual void Undo() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Undo", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.Undo();
-        }
-        
-        public virtual void Redo() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Redo", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.Redo();
-        }
-        
-        public virtual void Cut() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Cut", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.Cut();
-        }
-        
-        public virtual void Paste() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Paste", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.Paste();
-        }
-        
-        public virtual void Copy() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Copy", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.Copy();
-        }
-        
-        public virtual void Clear() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Clear", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.Clear();
-        }
-        
-        public virtual void SelectAll() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SelectAll", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.SelectAll();
-        }
-        
-        public virtual void ClearAll() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ClearAll", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ClearAll();
-        }
-        
-        public virtual void DoShowPagePropDlg() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoShowPagePropDlg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoShowPagePropDlg();
-        }
-        
-        public virtual void ShowPanWindow(bool bShow) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ShowPanWindow", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ShowPanWindow(bShow);
-        }
-        
-        public virtual bool GetDesignMode() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetDesignMode", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            bool retVal = this.ocx.GetDesignMode();
-            return retVal;
-        }
-        
-        public virtual void SetDesignMode(bool bMode) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetDesignMode", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.SetDesignMode(bMode);
-        }
-        
-        public virtual bool IsToolBoxVisible() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("IsToolBoxVisible", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            bool retVal = this.ocx.IsToolBoxVisible();
-            return retVal;
-        }
-        
-        public virtual void ShowToolBoxWindow(bool bShow) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ShowToolBoxWindow", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ShowToolBoxWindow(bShow);
-        }
-        
-        public virtual void SetZoomPercent(int nZoom) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetZoomPercent", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.SetZoomPercent(nZoom);
-        }
-        
-        public virtual void ZoomOut() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ZoomOut", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ZoomOut();
-        }
-        
-        public virtual void ZoomIn() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ZoomIn", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ZoomIn();
-        }
-        
-        public virtual void ZoomToFitPage() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ZoomToFitPage", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ZoomToFitPage();
-        }
-        
-        public virtual void ZoomToFitPageWidth() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ZoomToFitPageWidth", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ZoomToFitPageWidth();
-        }
-        
-        public virtual void ZoomToFitPageHeight() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ZoomToFitPageHeight", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ZoomToFitPageHeight();
-        }
-        
-        public virtual void ZoomToFitSelect() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ZoomToFitSelect", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ZoomToFitSelect();
-        }
-        
-        public virtual void DoZoomWithinRect() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoZoomWithinRect", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoZoomWithinRect();
-        }
-        
-        public virtual bool GetShowGrid() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetShowGrid", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            bool retVal = this.ocx.GetShowGrid();
-            return retVal;
-        }
-        
-        public virtual void SetShowGrid(bool bGrid) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetShowGrid", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.SetShowGrid(bGrid);
-        }
-        
-        public virtual void OnGridProp() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("OnGridProp", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.OnGridProp();
-        }
-        
-        public virtual void DoShowCompsSelectDlg() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoShowCompsSelectDlg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoShowCompsSelectDlg();
-        }
-        
-        public virtual void DoEditSpot() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoEditSpot", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoEditSpot();
-        }
-        
-        public virtual void Group() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Group", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.Group();
-        }
-        
-        public virtual void UnGroup() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("UnGroup", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.UnGroup();
-        }
-        
-        public virtual void DoMakeSubgraph() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoMakeSubgraph", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoMakeSubgraph();
-        }
-        
-        public virtual void UnGroupSubgraph() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("UnGroupSubgraph", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.UnGroupSubgraph();
-        }
-        
-        public virtual void DoRotate() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoRotate", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoRotate();
-        }
-        
-        public virtual void DoRotateLeft() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoRotateLeft", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoRotateLeft();
-        }
-        
-        public virtual void DoRotateRight() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoRotateRight", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoRotateRight();
-        }
-        
-        public virtual void DoFlipHorz() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoFlipHorz", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoFlipHorz();
-        }
-        
-        public virtual void DoFlipVert() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoFlipVert", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoFlipVert();
-        }
-        
-        public virtual void DoMoveFront() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoMoveFront", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoMoveFront();
-        }
-        
-        public virtual void DoMoveBack() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoMoveBack", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoMoveBack();
-        }
-        
-        public virtual void DoMoveForward() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoMoveForward", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoMoveForward();
-        }
-        
-        public virtual void DoMoveBackward() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoMoveBackward", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoMoveBackward();
-        }
-        
-        public virtual void DoAlignLeft() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoAlignLeft", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoAlignLeft();
-        }
-        
-        public virtual void DoAlignCenter() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoAlignCenter", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoAlignCenter();
-        }
-        
-        public virtual void DoAlignRight() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoAlignRight", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoAlignRight();
-        }
-        
-        public virtual void DoAlignTop() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoAlignTop", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoAlignTop();
-        }
-        
-        public virtual void DoAlignVcenter() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoAlignVcenter", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoAlignVcenter();
-        }
-        
-        public virtual void DoAlignBottom() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoAlignBottom", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoAlignBottom();
-        }
-        
-        public virtual void DoSizeWidth() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoSizeWidth", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoSizeWidth();
-        }
-        
-        public virtual void DoSizeHeight() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoSizeHeight", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoSizeHeight();
-        }
-        
-        public virtual void DoSizeAll() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoSizeAll", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoSizeAll();
-        }
-        
-        public virtual void DoAlignInviewHor() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoAlignInviewHor", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoAlignInviewHor();
-        }
-        
-        public virtual void DoAlignInviewVer() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoAlignInviewVer", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoAlignInviewVer();
-        }
-        
-        public virtual void DoSpaceAcross() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoSpaceAcross", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoSpaceAcross();
-        }
-        
-        public virtual void DoSpaceDown() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoSpaceDown", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoSpaceDown();
-        }
-        
-        public virtual void DoCmdNudgeleft() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoCmdNudgeleft", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoCmdNudgeleft();
-        }
-        
-        public virtual void DoCmdNudgeright() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoCmdNudgeright", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoCmdNudgeright();
-        }
-        
-        public virtual void DoCmdNudgetop() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoCmdNudgetop", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoCmdNudgetop();
-        }
-        
-        public virtual void DoCmdNudgebottom() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoCmdNudgebottom", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoCmdNudgebottom();
-        }
-        
-        public virtual void DoTabOrder() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoTabOrder", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoTabOrder();
-        }
-        
-        public virtual void DoShowTextDlg() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoShowTextDlg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoShowTextDlg();
-        }
-        
-        public virtual void DoShowBulletsDlg() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoShowBulletsDlg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoShowBulletsDlg();
-        }
-        
-        public virtual void DoShowLineDlg() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoShowLineDlg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoShowLineDlg();
-        }
-        
-        public virtual void DoShowProtDlg() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoShowProtDlg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoShowProtDlg();
-        }
-        
-        public virtual void DoShowFillDlg() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoShowFillDlg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoShowFillDlg();
-        }
-        
-        public virtual void DoShowShadowDlg() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoShowShadowDlg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoShowShadowDlg();
-        }
-        
-        public virtual void DoShowEventDlg() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoShowEventDlg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoShowEventDlg();
-        }
-        
-        public virtual void DoShowKeyDlg() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoShowKeyDlg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoShowKeyDlg();
-        }
-        
-        public virtual void DoShowPosAndSizeDlg() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoShowPosAndSizeDlg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoShowPosAndSizeDlg();
-        }
-        
-        public virtual void DoShowCustomDlg() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DoShowCustomDlg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DoShowCustomDlg();
-        }
-        
-        public virtual void ShowColorThemeDlg() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ShowColorThemeDlg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ShowColorThemeDlg();
-        }
-        
-        public virtual void AboutBox() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AboutBox", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.AboutBox();
-        }
-        
-        public virtual int AddSimplePathShape(int xStart, int yStart, int xEnd, int yEnd, short nType) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddSimplePathShape", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            int retVal = this.ocx.AddSimplePathShape(xStart, yStart, xEnd, yEnd, nType);
-            return retVal;
-        }
-        
-        public virtual int AddShapeByType(int nType, int xLeft, int yTop, int xRight, int yBottom, string lpszFileName) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddShapeByType", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            int retVal = this.ocx.AddShapeByType(nType, xLeft, yTop, xRight, yBottom, lpszFileName);
-            return retVal;
-        }
-        
-        public virtual void MPreparePtAry() {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MPreparePtAry", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.MPreparePtAry();
-        }
-        
-        public virtual void MAddPtToAry(int xPoint, int yPoint) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MAddPtToAry", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.MAddPtToAry(xPoint, yPoint);
-        }
-        
-        public virtual int AddPolylineShape(string strCaption) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddPolylineShape", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            int retVal = this.ocx.AddPolylineShape(strCaption);
-            return retVal;
-        }
-        
-        public virtual int AddRectShape(int xLeft, int xTop, int xRight, int xBottom, string lpszCaption) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddRectShape", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            int retVal = this.ocx.AddRectShape(xLeft, xTop, xRight, xBottom, lpszCaption);
-            return retVal;
-        }
-        
-        public virtual int AddDefaultPort(int portsshape, double xScale, double yScale) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddDefaultPort", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            int retVal = this.ocx.AddDefaultPort(portsshape, xScale, yScale);
-            return retVal;
-        }
-        
-        public virtual int AddEllipseShape(int xLeft, int xTop, int xRight, int xBottom, string lpszCaption) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddEllipseShape", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            int retVal = this.ocx.AddEllipseShape(xLeft, xTop, xRight, xBottom, lpszCaption);
-            return retVal;
-        }
-        
-        public virtual int ConnectWithTwoPorts(int portFirst, int portSecond) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ConnectWithTwoPorts", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            int retVal = this.ocx.ConnectWithTwoPorts(portFirst, portSecond);
-            return retVal;
-        }
-        
-        public virtual void ChangeSingleShapeColorProp(int shape, int crValue, int nPropID) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ChangeSingleShapeColorProp", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ChangeSingleShapeColorProp(shape, crValue, nPropID);
-        }
-        
-        public virtual void ChangeSingleShapeStringProp(int shape, string strValue, int nPropID) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ChangeSingleShapeStringProp", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ChangeSingleShapeStringProp(shape, strValue, nPropID);
-        }
-        
-        public virtual void ChangeSingleShapeIntProp(int shape, int nValue, int nPropID) {
-            if ((this.ocx == null)) {
-                throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ChangeSingleShapeIntProp", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.ChangeSingleShapeIntProp(shape, nValue, nPropID);
-        }
-        
-        protected override void CreateSink() {
-            try {
-                this.eventMulticaster = new AxRENTATODiagramEventMulticaster(this);
-                this.cookie = new System.Windows.Forms.AxHost.ConnectionPointCookie(this.ocx, this.eventMulticaster, typeof(SolsaDex._DUCCDiagramEvents));
-            }
-            catch (System.Exception ) {
-            }
-        }
-        
-        protected override void DetachSink() {
-            try {
-                this.cookie.Disconnect();
-            }
-            catch (System.Exception ) {
-            }
-        }
-        
-        protected override void AttachInterfaces() {
-            try {
-                this.ocx = ((SolsaDex._DUCCDiagram)(this.GetOcx()));
-            }
-            catch (System.Exception ) {
+    [System.ComponentModel.DesignTimeVisible(true)]
+    [System.ComponentModel.DefaultEvent("DoInitialUpdate")]
+    [System.Windows.Forms.AxHost.ClsidAttribute("{b6a3bf2c-f770-4182-be7f-103bf2c76826}")]
+    public partial class AxRENTATODiagram : System.Windows.Forms.AxHost {
+        
+        /// <summary>
+        /// This is the control's dispatch interface. It is null whenever no live ActiveX instance
+        /// is attached, and every property guard below tests this field.
+        /// </summary>
+        private SolsaDex._DUCCDiagram ocx;
+        
+        private AxRENTATODiagramEventMulticaster eventMulticaster;
+
+        /// <summary>
+        /// This holds the connection-point subscription to the control's event source.
+        /// </summary>
+        private System.Windows.Forms.AxHost.ConnectionPointCookie cookie;
+        
+        /// <summary>
+        /// Each event field stays null until the first handler subscribes, so anything that raises
+        /// one of them has to allow for null. A field also returns to null when its last handler is
+        /// removed.
+        /// </summary>
+        private _DUCCDiagramEvents_OnSwitchCloseEventHandler onSwitchClose;
+        
+        private _DUCCDiagramEvents_DoStatusChangeEventHandler doStatusChange;
+        
+        private System.EventHandler afterSizePoint;
+        
+        private System.EventHandler afterMoveLinkPoint;
+
+        private System.EventHandler afterMoveCenterPoint;
+
+        private System.EventHandler afterMoveAnchor;
+
+        private System.EventHandler afterMoveSecondAnchor;
+
+        private System.EventHandler afterMoveThirdAnchor;
+
+        private System.EventHandler afterMoveFourAnchor;
+
+        private System.EventHandler afterMoveFiveAnchor;
+
+        private System.EventHandler afterAddPoint;
+
+        private System.EventHandler afterDeletePoint;
+
+        private System.EventHandler afterRemoveShape;
+
+        private System.EventHandler afterResizeShape;
+
+        private System.EventHandler afterRotateShape;
+
+        private _DUCCDiagramEvents_AfterAddShapeEventHandler afterAddShape;
+        
+        private _DUCCDiagramEvents_BeforeRemoveShapeEventHandler beforeRemoveShape;
+        
+        private _DUCCDiagramEvents_ActionDoneEventHandler actionDone;
+        
+        private _DUCCDiagramEvents_BeforeDragShapeEventHandler beforeDragShape;
+        
+        private _DUCCDiagramEvents_BeforeShapeDropEventHandler beforeShapeDrop;
+        
+        private _DUCCDiagramEvents_BeforeDeleteShapeEventHandler beforeDeleteShape;
+        
+        private _DUCCDiagramEvents_BeforeChangeLinkPortEventHandler beforeChangeLinkPort;
+        
+        private _DUCCDiagramEvents_BeforeLinkAddedEventHandler beforeLinkAdded;
+        
+        private _DUCCDiagramEvents_BeforeDrawLinkEventHandler beforeDrawLink;
+        
+        private _DUCCDiagramEvents_BeforeLinkCreatedEventHandler beforeLinkCreated;
+        
+        private _DUCCDiagramEvents_AllowEditingEventHandler allowEditing;
+        
+        private System.EventHandler docModified;
+        
+        private _DUCCDiagramEvents_AfterTextEnterEventHandler afterTextEnter;
+        
+        private _DUCCDiagramEvents_ButtonClickedEventHandler buttonClicked;
+        
+        private _DUCCDiagramEvents_InitLinkShapeEventHandler initLinkShape;
+        
+        private System.EventHandler doShowProtDlgEvent;
+        
+        private _DUCCDiagramEvents_BeforeDrawToImageEventHandler beforeDrawToImage;
+        
+        private _DUCCDiagramEvents_BeforeDoubleClickOnShapeEventHandler beforeDoubleClickOnShape;
+        
+        private _DUCCDiagramEvents_OnSwitchOpenEventHandler onSwitchOpen;
+        
+        private System.EventHandler doEditSpotEvent;
+
+        private System.EventHandler setModifiedFlagEvent;
+
+        private _DUCCDiagramEvents_DoHitTestEventHandler doHitTest;
+
+        private _DUCCDiagramEvents_DoHitTestPortEventHandler doHitTestPort;
+
+        private System.EventHandler doOnPrepareDC;
+
+        private _DUCCDiagramEvents_DoLButtonDownEventHandler doLButtonDown;
+
+        private _DUCCDiagramEvents_DoLButtonUpEventHandler doLButtonUp;
+
+        private _DUCCDiagramEvents_DoLButtonDblClkEventHandler doLButtonDblClk;
+
+        private _DUCCDiagramEvents_DoMouseMoveEventHandler doMouseMove;
+
+        private _DUCCDiagramEvents_DoRButtonDblClkEventHandler doRButtonDblClk;
+
+        private _DUCCDiagramEvents_DoRButtonDownEventHandler doRButtonDown;
+
+        private _DUCCDiagramEvents_DoRButtonUpEventHandler doRButtonUp;
+
+        private _DUCCDiagramEvents_DoSizeEventHandler doSize;
+
+        private _DUCCDiagramEvents_DoContextMenuEventHandler doContextMenu;
+
+        private System.EventHandler ba;
+
+        private _DUCCDiagramEvents_OnContextClickBackgroundEventHandler onContextClickBackground;
+
+        private _DUCCDiagramEvents_OnContextClickLinkEventHandler onContextClickLink;
+
+        private _DUCCDiagramEvents_OnContextClickShapeEventHandler onContextClickShape;
+
+        private _DUCCDiagramEvents_DoInitShowLabelEventHandler doInitShowLabel;
+
+        private _DUCCDiagramEvents_DoubleClickOnShapeEventHandler doubleClickOnShape;
+
+        private _DUCCDiagramEvents_OnClickOnShapeEventHandler onClickOnShape;
+
+        private _DUCCDiagramEvents_OnDblClickOnShapeEventHandler onDblClickOnShape;
+
+        private System.EventHandler bi;
+
+        private System.EventHandler bj;
+
+        private _DUCCDiagramEvents_DoAfterEditTextEventHandler doAfterEditText;
+
+        private _DUCCDiagramEvents_DoAfterEditBoxChangedEventHandler doAfterEditBoxChanged;
+
+        private _DUCCDiagramEvents_DoAfterComboBoxChangedEventHandler doAfterComboBoxChanged;
+
+        private _DUCCDiagramEvents_DoBeforeLinkCreatedEventHandler doBeforeLinkCreated;
+
+        private _DUCCDiagramEvents_DoStartLinkEventEventHandler doStartLinkEvent;
+
+        private System.EventHandler bp;
+
+        private System.EventHandler bq;
+
+        private System.EventHandler br;
+
+        private System.EventHandler bs;
+
+        private System.EventHandler bt;
+
+        private System.EventHandler bu;
+
+        private System.EventHandler bv;
+
+        private System.EventHandler bw;
+
+        private System.EventHandler bx;
+
+        private System.EventHandler bz;
+
+        private System.EventHandler ca;
+
+        private System.EventHandler cb;
+
+        private System.EventHandler cc;
+
+        private System.EventHandler cd;
+
+        private System.EventHandler ce;
+
+        private System.EventHandler cf;
+
+        private System.EventHandler cg;
+
+        private System.EventHandler ch;
+
+        private System.EventHandler ci;
+
+        private System.EventHandler cj;
+
+        private System.EventHandler ck;
+
+        private System.EventHandler cl;
+
+        private System.EventHandler cm;
+
+        private System.EventHandler cn;
+
+        private System.EventHandler co;
+
+        private System.EventHandler cp;
+
+        private System.EventHandler cq;
+
+        private System.EventHandler cr;
+
+        private System.EventHandler cs;
+
+        private System.EventHandler ct;
+
+        private System.EventHandler cu;
+
+        private System.EventHandler cv;
+
+        private System.EventHandler cw;
+
+        private _DUCCDiagramEvents_RotateAngleEventHandler rotateAngle;
+        
+        private System.EventHandler da;
+        
+        private System.EventHandler db;
+        
+        private _DUCCDiagramEvents_DoSizeCanvasEventHandler doSizeCanvas;
+        
+        private _DUCCDiagramEvents_DoInitCreateShapeEventHandler doInitCreateShape;
+        
+        private System.EventHandler de;
+        
+        private _DUCCDiagramEvents_DoWriteDataEventHandler doWriteData;
+
+        private System.EventHandler dg;
+
+        private System.EventHandler dh;
+
+        private System.EventHandler di;
+
+        private System.EventHandler dj;
+
+        private System.EventHandler dk;
+
+        private System.EventHandler dl;
+
+        private System.EventHandler dm;
+
+        private System.EventHandler dn;
+
+        private System.EventHandler dp;
+
+        private System.EventHandler dq;
+
+        private System.EventHandler dr;
+
+        private System.EventHandler ds;
+
+        private System.EventHandler dt;
+
+        private System.EventHandler du;
+
+        private System.EventHandler dv;
+
+        private _DUCCDiagramEvents_DoZoomPercentEventHandler doZoomPercent;
+
+        private System.EventHandler dx;
+
+        private System.EventHandler dy;
+
+        private System.EventHandler dz;
+
+        private System.EventHandler ea;
+
+        private System.EventHandler eb;
+
+        private System.EventHandler ec;
+        
+        private _DUCCDiagramEvents_DoZoomToRectEventHandler doZoomToRect;
+        
+        private System.EventHandler ee;
+        
+        private System.EventHandler ef;
+        
+        private System.EventHandler eg;
+
+        private System.EventHandler eh;
+        
+        /// <summary>
+        /// The CLSID string passed to the base class must match the ClsidAttribute on the class.
+        /// AxHost uses it to create the COM object, so if the two differ, creation fails or loads a
+        /// different control.
+        /// </summary>
+        public AxRENTATODiagram() : 
+                base("b6a3bf2c-f770-4182-be7f-103bf2c76826") {
+            // This registers AboutBox as the handler AxHost calls when the user asks for the
+            // control's about box.
+            this.SetAboutBoxDelegate(new System.Windows.Forms.AxHost.AboutBoxDelegate(this.AboutBox));
+        }
+
+        /// <summary>
+        /// The attribute keeps the Windows Forms designer from writing this value into generated
+        /// initialization code, so the designer never has to read it from a control that may not
+        /// exist yet. The same applies to every property below that carries it.
+        /// </summary>
+        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
+        [System.Runtime.InteropServices.DispId(1)]
+        public virtual int CanvasWidth {
+            get {
+                // The field stays null until the hosted ActiveX control has been created and
+                // attached. Any read or write before that point throws
+                // InvalidActiveXStateException, which names the property and says whether it was a
+                // get or a set. Callers should therefore touch these properties only after the
+                // control handle exists.
+                if ((this.ocx == null)) {
+                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("CanvasWidth", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                }
+                // This passes straight through to the hosted control. The wrapper adds no range
+                // check, so whatever the control does with a zero or negative width is its own
+                // behaviour.
+                return this.ocx.CanvasWidth;
+            }
+            // The setter uses the same guard as the getter but reports PropertySet, so the
+            // exception shows which direction of access failed.
+            set {
+                if ((this.ocx == null)) {
+                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("CanvasWidth", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                }
+                this.ocx.CanvasWidth = value;
             }
         }
         
         /// <summary>
-        /// Off Windows there is no COM, and AxHost.CreateHandle throws. The wrapper then creates the
-        /// class that App.config registers under its CLSID (a key per CLSID, as the registry holds on
-        /// Windows), attaches it as ocx, advises the event multicaster on its connection point and,
-        /// when the class is a Control, shows it in the wrapper's place. On Windows, AxHost's own path.
+        /// DispId 2 has to match the member's dispatch ID in the control's type library. If it is
+        /// renumbered, late-bound calls reach a different member.
         /// </summary>
-        protected override void CreateHandle() {
-            if ((System.Environment.OSVersion.Platform == System.PlatformID.Win32NT)) {
-                base.CreateHandle();
-                return;
+        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
+        [System.Runtime.InteropServices.DispId(2)]
+        public virtual int CanvasHeight {
+            get {
+                if ((this.ocx == null)) {
+                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("CanvasHeight", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                }
+                // Like the width, the height is read live from the control every time and is never
+                // cached in this wrapper.
+                return this.ocx.CanvasHeight;
             }
-            if ((this.ocx != null)) {
-                return;
-            }
-            string clsid = ((System.Windows.Forms.AxHost.ClsidAttribute)(System.Attribute.GetCustomAttribute(this.GetType(), typeof(System.Windows.Forms.AxHost.ClsidAttribute)))).Value;
-            object control = System.Activator.CreateInstance(System.Type.GetType(System.Configuration.ConfigurationManager.AppSettings[clsid], true));
-            this.ocx = ((SolsaDex._DUCCDiagram)(control));
-            this.eventMulticaster = new AxRENTATODiagramEventMulticaster(this);
-            System.Guid eventsGuid = typeof(SolsaDex._DUCCDiagramEvents).GUID;
-            System.Runtime.InteropServices.ComTypes.IConnectionPoint connectionPoint;
-            ((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(control)).FindConnectionPoint(ref eventsGuid, out connectionPoint);
-            int adviseCookie;
-            connectionPoint.Advise(this.eventMulticaster, out adviseCookie);
-            System.Windows.Forms.Control view = control as System.Windows.Forms.Control;
-            System.Windows.Forms.Control parent = this.Parent;
-            if (((view != null) && (parent != null))) {
-                // The wrapper never gets a window here, so the control takes its bounds and its
-                // place among the parent's children.
-                view.Dock = this.Dock;
-                view.Anchor = this.Anchor;
-                view.Bounds = this.Bounds;
-                int index = parent.Controls.GetChildIndex(this);
-                parent.Controls.Remove(this);
-                parent.Controls.Add(view);
-                parent.Controls.SetChildIndex(view, index);
+            set {
+                if ((this.ocx == null)) {
+                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("CanvasHeight", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                }
+                this.ocx.CanvasHeight = value;
             }
         }
         
-        internal void RaiseOnOnSwitchClose(object sender, _DUCCDiagramEvents_OnSwitchCloseEvent e) {
-            if ((this.onSwitchClose != null)) {
-                this.onSwitchClose(sender, e);
+        /// <summary>
+        /// The property is exposed as CtlParent rather than Parent so it does not clash with
+        /// Control.Parent, which this class inherits through AxHost. Callers who use Parent get the
+        /// Windows Forms parent, not this value.
+        /// </summary>
+        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
+        [System.Runtime.InteropServices.DispId(1982)]
+        public virtual object CtlParent {
+            get {
+                if ((this.ocx == null)) {
+                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("CtlParent", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                }
+                // The value is returned as a plain object. Its real type depends on the control,
+                // so callers must cast it themselves.
+                return this.ocx.Parent;
+            }
+            set {
+                if ((this.ocx == null)) {
+                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("CtlParent", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                }
+                this.ocx.Parent = value;
             }
         }
         
-        internal void RaiseOnDoStatusChange(object sender, _DUCCDiagramEvents_DoStatusChangeEvent e) {
-            if ((this.doStatusChange != null)) {
-                this.doStatusChange(sender, e);
+        /// <summary>
+        /// Like CtlParent, this is typed as object and passed to the control without any checking
+        /// here.
+        /// </summary>
+        [System.Runtime.InteropServices.DispId(1981)]
+        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
+        public virtual object Root {
+            get {
+                if ((this.ocx == null)) {
+                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Root", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                }
+                return this.ocx.Root;
+            }
+            set {
+                if ((this.ocx == null)) {
+                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Root", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                }
+                this.ocx.Root = value;
             }
         }
         
-        internal void RaiseOnAfterSizePoint(object sender, System.EventArgs e) {
-            if ((this.afterSizePoint != null)) {
-                this.afterSizePoint(sender, e);
+        /// <summary>
+        /// Browsable(false) hides the property from the property grid. A page object only has
+        /// meaning at run time, once the control is live.
+        /// </summary>
+        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
+        [System.Runtime.InteropServices.DispId(1979)]
+        [System.ComponentModel.Browsable(false)]
+        public virtual SolsaDex.Page ActivePage {
+            get {
+                if ((this.ocx == null)) {
+                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ActivePage", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                }
+                // This returns the control's current page object each time it is read. Holding on
+                // to the result does not follow later page switches.
+                return this.ocx.ActivePage;
+            }
+            set {
+                if ((this.ocx == null)) {
+                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ActivePage", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                }
+                this.ocx.ActivePage = value;
             }
         }
         
-        internal void RaiseOnAfterMoveLinkPoint(object sender, System.EventArgs e) {
-            if ((this.afterMoveLinkPoint != null)) {
-                this.afterMoveLinkPoint(sender, e);
+        /// <summary>
+        /// This is hidden from the designer for the same reason as ActivePage. Its DispId of 1980
+        /// must stay in step with the control's interface.
+        /// </summary>
+        [System.Runtime.InteropServices.DispId(1980)]
+        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
+        [System.ComponentModel.Browsable(false)]
+        public virtual SolsaDex.Window ActiveWindow {
+            get {
+                if ((this.ocx == null)) {
+                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ActiveWindow", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                }
+                return this.ocx.ActiveWindow;
+            }
+            set {
+                if ((this.ocx == null)) {
+                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ActiveWindow", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                }
+                this.ocx.ActiveWindow = value;
+            }
+        }
+
+        /// <summary>
+        /// Every event below follows the same pattern. The add and remove accessors are marked
+        /// Synchronized, so they lock on this instance. That lock stops two threads that subscribe
+        /// at the same moment from each reading the old list and overwriting the other's change.
+        /// </summary>
+        public event _DUCCDiagramEvents_OnSwitchCloseEventHandler OnSwitchClose {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                // Delegate.Combine builds a new invocation list and leaves the old one unchanged.
+                // Combining with a null field just gives back the new handler. Adding the same
+                // handler twice makes it run twice.
+                this.onSwitchClose = ((_DUCCDiagramEvents_OnSwitchCloseEventHandler)(System.Delegate.Combine(this.onSwitchClose, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                // Delegate.Remove takes out the last matching entry. It returns null once the list
+                // is empty. If the handler was never added, the list comes back unchanged and no
+                // error is raised.
+                this.onSwitchClose = ((_DUCCDiagramEvents_OnSwitchCloseEventHandler)(System.Delegate.Remove(this.onSwitchClose, value)));
             }
         }
         
-        internal void RaiseOnAfterMoveCenterPoint(object sender, System.EventArgs e) {
-            if ((this.afterMoveCenterPoint != null)) {
-                this.afterMoveCenterPoint(sender, e);
+        public event _DUCCDiagramEvents_DoStatusChangeEventHandler DoStatusChange {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.doStatusChange = ((_DUCCDiagramEvents_DoStatusChangeEventHandler)(System.Delegate.Combine(this.doStatusChange, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.doStatusChange = ((_DUCCDiagramEvents_DoStatusChangeEventHandler)(System.Delegate.Remove(this.doStatusChange, value)));
             }
         }
         
-        internal void RaiseOnAfterMoveAnchor(object sender, System.EventArgs e) {
-            if ((this.afterMoveAnchor != null)) {
-                this.afterMoveAnchor(sender, e);
+        /// <summary>
+        /// This event uses the plain System.EventHandler, so subscribers receive no event-specific
+        /// data. The same is true of every EventHandler-typed event that follows.
+        /// </summary>
+        public event System.EventHandler AfterSizePoint {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.afterSizePoint = ((System.EventHandler)(System.Delegate.Combine(this.afterSizePoint, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.afterSizePoint = ((System.EventHandler)(System.Delegate.Remove(this.afterSizePoint, value)));
             }
         }
         
-        internal void RaiseOnAfterMoveSecondAnchor(object sender, System.EventArgs e) {
-            if ((this.afterMoveSecondAnchor != null)) {
-                this.afterMoveSecondAnchor(sender, e);
+        public event System.EventHandler AfterMoveLinkPoint {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.afterMoveLinkPoint = ((System.EventHandler)(System.Delegate.Combine(this.afterMoveLinkPoint, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.afterMoveLinkPoint = ((System.EventHandler)(System.Delegate.Remove(this.afterMoveLinkPoint, value)));
             }
         }
         
-        internal void RaiseOnAfterMoveThirdAnchor(object sender, System.EventArgs e) {
-            if ((this.afterMoveThirdAnchor != null)) {
-                this.afterMoveThirdAnchor(sender, e);
+        public event System.EventHandler AfterMoveCenterPoint {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.afterMoveCenterPoint = ((System.EventHandler)(System.Delegate.Combine(this.afterMoveCenterPoint, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.afterMoveCenterPoint = ((System.EventHandler)(System.Delegate.Remove(this.afterMoveCenterPoint, value)));
             }
         }
         
-        internal void RaiseOnAfterMoveFourAnchor(object sender, System.EventArgs e) {
-            if ((this.afterMoveFourAnchor != null)) {
-                this.afterMoveFourAnchor(sender, e);
+        public event System.EventHandler AfterMoveAnchor {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.afterMoveAnchor = ((System.EventHandler)(System.Delegate.Combine(this.afterMoveAnchor, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.afterMoveAnchor = ((System.EventHandler)(System.Delegate.Remove(this.afterMoveAnchor, value)));
             }
         }
         
-        internal void RaiseOnAfterMoveFiveAnchor(object sender, System.EventArgs e) {
-            if ((this.afterMoveFiveAnchor != null)) {
-                this.afterMoveFiveAnchor(sender, e);
+        public event System.EventHandler AfterMoveSecondAnchor {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.afterMoveSecondAnchor = ((System.EventHandler)(System.Delegate.Combine(this.afterMoveSecondAnchor, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.afterMoveSecondAnchor = ((System.EventHandler)(System.Delegate.Remove(this.afterMoveSecondAnchor, value)));
             }
         }
         
-        internal void RaiseOnAfterAddPoint(object sender, System.EventArgs e) {
-            if ((this.afterAddPoint != null)) {
-                this.afterAddPoint(sender, e);
+        public event System.EventHandler AfterMoveThirdAnchor {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.afterMoveThirdAnchor = ((System.EventHandler)(System.Delegate.Combine(this.afterMoveThirdAnchor, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.afterMoveThirdAnchor = ((System.EventHandler)(System.Delegate.Remove(this.afterMoveThirdAnchor, value)));
             }
         }
         
-        internal void RaiseOnAfterDeletePoint(object sender, System.EventArgs e) {
-            if ((this.afterDeletePoint != null)) {
-                this.afterDeletePoint(sender, e);
+        public event System.EventHandler AfterMoveFourAnchor {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.afterMoveFourAnchor = ((System.EventHandler)(System.Delegate.Combine(this.afterMoveFourAnchor, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.afterMoveFourAnchor = ((System.EventHandler)(System.Delegate.Remove(this.afterMoveFourAnchor, value)));
             }
         }
         
-        internal void RaiseOnAfterRemoveShape(object sender, System.EventArgs e) {
-            if ((this.afterRemoveShape != null)) {
-                this.afterRemoveShape(sender, e);
+        public event System.EventHandler AfterMoveFiveAnchor {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.afterMoveFiveAnchor = ((System.EventHandler)(System.Delegate.Combine(this.afterMoveFiveAnchor, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.afterMoveFiveAnchor = ((System.EventHandler)(System.Delegate.Remove(this.afterMoveFiveAnchor, value)));
             }
         }
         
-        internal void RaiseOnAfterResizeShape(object sender, System.EventArgs e) {
-            if ((this.afterResizeShape != null)) {
-                this.afterResizeShape(sender, e);
+        public event System.EventHandler AfterAddPoint {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.afterAddPoint = ((System.EventHandler)(System.Delegate.Combine(this.afterAddPoint, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.afterAddPoint = ((System.EventHandler)(System.Delegate.Remove(this.afterAddPoint, value)));
             }
         }
         
-        internal void RaiseOnAfterRotateShape(object sender, System.EventArgs e) {
-            if ((this.afterRotateShape != null)) {
-                this.afterRotateShape(sender, e);
+        public event System.EventHandler AfterDeletePoint {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.afterDeletePoint = ((System.EventHandler)(System.Delegate.Combine(this.afterDeletePoint, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.afterDeletePoint = ((System.EventHandler)(System.Delegate.Remove(this.afterDeletePoint, value)));
             }
         }
         
-        internal void RaiseOnAfterAddShape(object sender, _DUCCDiagramEvents_AfterAddShapeEvent e) {
-            if ((this.afterAddShape != null)) {
-                this.afterAddShape(sender, e);
+        public event System.EventHandler AfterRemoveShape {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.afterRemoveShape = ((System.EventHandler)(System.Delegate.Combine(this.afterRemoveShape, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.afterRemoveShape = ((System.EventHandler)(System.Delegate.Remove(this.afterRemoveShape, value)));
             }
         }
         
-        internal void RaiseOnBeforeRemoveShape(object sender, _DUCCDiagramEvents_BeforeRemoveShapeEvent e) {
-            if ((this.beforeRemoveShape != null)) {
-                this.beforeRemoveShape(sender, e);
+        public event System.EventHandler AfterResizeShape {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.afterResizeShape = ((System.EventHandler)(System.Delegate.Combine(this.afterResizeShape, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.afterResizeShape = ((System.EventHandler)(System.Delegate.Remove(this.afterResizeShape, value)));
             }
         }
         
-        internal void RaiseOnActionDone(object sender, _DUCCDiagramEvents_ActionDoneEvent e) {
-            if ((this.actionDone != null)) {
-                this.actionDone(sender, e);
+        public event System.EventHandler AfterRotateShape {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.afterRotateShape = ((System.EventHandler)(System.Delegate.Combine(this.afterRotateShape, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.afterRotateShape = ((System.EventHandler)(System.Delegate.Remove(this.afterRotateShape, value)));
             }
         }
         
-        internal void RaiseOnBeforeDragShape(object sender, _DUCCDiagramEvents_BeforeDragShapeEvent e) {
-            if ((this.beforeDragShape != null)) {
-                this.beforeDragShape(sender, e);
+        public event _DUCCDiagramEvents_AfterAddShapeEventHandler AfterAddShape {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.afterAddShape = ((_DUCCDiagramEvents_AfterAddShapeEventHandler)(System.Delegate.Combine(this.afterAddShape, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.afterAddShape = ((_DUCCDiagramEvents_AfterAddShapeEventHandler)(System.Delegate.Remove(this.afterAddShape, value)));
             }
         }
         
-        internal void RaiseOnBeforeShapeDrop(object sender, _DUCCDiagramEvents_BeforeShapeDropEvent e) {
-            if ((this.beforeShapeDrop != null)) {
-                this.beforeShapeDrop(sender, e);
+        /// <summary>
+        /// This is a Before event, so its handler type presumably lets a subscriber influence the
+        /// action that follows. What the arguments can change is decided by the delegate type and
+        /// the control, not by this wrapper.
+        /// </summary>
+        public event _DUCCDiagramEvents_BeforeRemoveShapeEventHandler BeforeRemoveShape {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.beforeRemoveShape = ((_DUCCDiagramEvents_BeforeRemoveShapeEventHandler)(System.Delegate.Combine(this.beforeRemoveShape, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.beforeRemoveShape = ((_DUCCDiagramEvents_BeforeRemoveShapeEventHandler)(System.Delegate.Remove(this.beforeRemoveShape, value)));
             }
         }
         
-        internal void RaiseOnBeforeDeleteShape(object sender, _DUCCDiagramEvents_BeforeDeleteShapeEvent e) {
-            if ((this.beforeDeleteShape != null)) {
-                this.beforeDeleteShape(sender, e);
+        public event _DUCCDiagramEvents_ActionDoneEventHandler ActionDone {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.actionDone = ((_DUCCDiagramEvents_ActionDoneEventHandler)(System.Delegate.Combine(this.actionDone, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.actionDone = ((_DUCCDiagramEvents_ActionDoneEventHandler)(System.Delegate.Remove(this.actionDone, value)));
             }
         }
         
-        internal void RaiseOnBeforeChangeLinkPort(object sender, _DUCCDiagramEvents_BeforeChangeLinkPortEvent e) {
-            if ((this.beforeChangeLinkPort != null)) {
-                this.beforeChangeLinkPort(sender, e);
+        public event _DUCCDiagramEvents_BeforeDragShapeEventHandler BeforeDragShape {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.beforeDragShape = ((_DUCCDiagramEvents_BeforeDragShapeEventHandler)(System.Delegate.Combine(this.beforeDragShape, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.beforeDragShape = ((_DUCCDiagramEvents_BeforeDragShapeEventHandler)(System.Delegate.Remove(this.beforeDragShape, value)));
             }
         }
         
-        internal void RaiseOnBeforeLinkAdded(object sender, _DUCCDiagramEvents_BeforeLinkAddedEvent e) {
-            if ((this.beforeLinkAdded != null)) {
-                this.beforeLinkAdded(sender, e);
+        public event _DUCCDiagramEvents_BeforeShapeDropEventHandler BeforeShapeDrop {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.beforeShapeDrop = ((_DUCCDiagramEvents_BeforeShapeDropEventHandler)(System.Delegate.Combine(this.beforeShapeDrop, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.beforeShapeDrop = ((_DUCCDiagramEvents_BeforeShapeDropEventHandler)(System.Delegate.Remove(this.beforeShapeDrop, value)));
             }
         }
         
-        internal void RaiseOnBeforeDrawLink(object sender, _DUCCDiagramEvents_BeforeDrawLinkEvent e) {
-            if ((this.beforeDrawLink != null)) {
-                this.beforeDrawLink(sender, e);
+        public event _DUCCDiagramEvents_BeforeDeleteShapeEventHandler BeforeDeleteShape {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.beforeDeleteShape = ((_DUCCDiagramEvents_BeforeDeleteShapeEventHandler)(System.Delegate.Combine(this.beforeDeleteShape, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.beforeDeleteShape = ((_DUCCDiagramEvents_BeforeDeleteShapeEventHandler)(System.Delegate.Remove(this.beforeDeleteShape, value)));
             }
         }
         
-        internal void RaiseOnBeforeLinkCreated(object sender, _DUCCDiagramEvents_BeforeLinkCreatedEvent e) {
-            if ((this.beforeLinkCreated != null)) {
-                this.beforeLinkCreated(sender, e);
+        public event _DUCCDiagramEvents_BeforeChangeLinkPortEventHandler BeforeChangeLinkPort {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.beforeChangeLinkPort = ((_DUCCDiagramEvents_BeforeChangeLinkPortEventHandler)(System.Delegate.Combine(this.beforeChangeLinkPort, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.beforeChangeLinkPort = ((_DUCCDiagramEvents_BeforeChangeLinkPortEventHandler)(System.Delegate.Remove(this.beforeChangeLinkPort, value)));
             }
         }
         
-        internal void RaiseOnAllowEditing(object sender, _DUCCDiagramEvents_AllowEditingEvent e) {
-            if ((this.allowEditing != null)) {
-                this.allowEditing(sender, e);
+        public event _DUCCDiagramEvents_BeforeLinkAddedEventHandler BeforeLinkAdded {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.beforeLinkAdded = ((_DUCCDiagramEvents_BeforeLinkAddedEventHandler)(System.Delegate.Combine(this.beforeLinkAdded, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.beforeLinkAdded = ((_DUCCDiagramEvents_BeforeLinkAddedEventHandler)(System.Delegate.Remove(this.beforeLinkAdded, value)));
             }
         }
         
-        internal void RaiseOnDocModified(object sender, System.EventArgs e) {
-            if ((this.docModified != null)) {
-                this.docModified(sender, e);
+        public event _DUCCDiagramEvents_BeforeDrawLinkEventHandler BeforeDrawLink {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.beforeDrawLink = ((_DUCCDiagramEvents_BeforeDrawLinkEventHandler)(System.Delegate.Combine(this.beforeDrawLink, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.beforeDrawLink = ((_DUCCDiagramEvents_BeforeDrawLinkEventHandler)(System.Delegate.Remove(this.beforeDrawLink, value)));
             }
         }
         
-        internal void RaiseOnAfterTextEnter(object sender, _DUCCDiagramEvents_AfterTextEnterEvent e) {
-            if ((this.afterTextEnter != null)) {
-                this.afterTextEnter(sender, e);
+        public event _DUCCDiagramEvents_BeforeLinkCreatedEventHandler BeforeLinkCreated {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.beforeLinkCreated = ((_DUCCDiagramEvents_BeforeLinkCreatedEventHandler)(System.Delegate.Combine(this.beforeLinkCreated, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.beforeLinkCreated = ((_DUCCDiagramEvents_BeforeLinkCreatedEventHandler)(System.Delegate.Remove(this.beforeLinkCreated, value)));
             }
         }
         
-        internal void RaiseOnButtonClicked(object sender, _DUCCDiagramEvents_ButtonClickedEvent e) {
-            if ((this.buttonClicked != null)) {
-                this.buttonClicked(sender, e);
+        /// <summary>
+        /// Adding or removing a handler here only changes the delegate list held by this wrapper.
+        /// Nothing is sent to the control when that happens.
+        /// </summary>
+        public event _DUCCDiagramEvents_AllowEditingEventHandler AllowEditing {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.allowEditing = ((_DUCCDiagramEvents_AllowEditingEventHandler)(System.Delegate.Combine(this.allowEditing, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.allowEditing = ((_DUCCDiagramEvents_AllowEditingEventHandler)(System.Delegate.Remove(this.allowEditing, value)));
             }
         }
         
-        internal void RaiseOnInitLinkShape(object sender, _DUCCDiagramEvents_InitLinkShapeEvent e) {
-            if ((this.initLinkShape != null)) {
-                this.initLinkShape(sender, e);
+        public event System.EventHandler DocModified {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.docModified = ((System.EventHandler)(System.Delegate.Combine(this.docModified, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.docModified = ((System.EventHandler)(System.Delegate.Remove(this.docModified, value)));
             }
         }
         
-        internal void RaiseOnDoShowProtDlgEvent(object sender, System.EventArgs e) {
-            if ((this.doShowProtDlgEvent != null)) {
-                this.doShowProtDlgEvent(sender, e);
+        public event _DUCCDiagramEvents_AfterTextEnterEventHandler AfterTextEnter {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.afterTextEnter = ((_DUCCDiagramEvents_AfterTextEnterEventHandler)(System.Delegate.Combine(this.afterTextEnter, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.afterTextEnter = ((_DUCCDiagramEvents_AfterTextEnterEventHandler)(System.Delegate.Remove(this.afterTextEnter, value)));
             }
         }
         
-        internal void RaiseOnBeforeDrawToImage(object sender, _DUCCDiagramEvents_BeforeDrawToImageEvent e) {
-            if ((this.beforeDrawToImage != null)) {
-                this.beforeDrawToImage(sender, e);
+        public event _DUCCDiagramEvents_ButtonClickedEventHandler ButtonClicked {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.buttonClicked = ((_DUCCDiagramEvents_ButtonClickedEventHandler)(System.Delegate.Combine(this.buttonClicked, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.buttonClicked = ((_DUCCDiagramEvents_ButtonClickedEventHandler)(System.Delegate.Remove(this.buttonClicked, value)));
             }
         }
         
-        internal void RaiseOnBeforeDoubleClickOnShape(object sender, _DUCCDiagramEvents_BeforeDoubleClickOnShapeEvent e) {
-            if ((this.beforeDoubleClickOnShape != null)) {
-                this.beforeDoubleClickOnShape(sender, e);
+        public event _DUCCDiagramEvents_InitLinkShapeEventHandler InitLinkShape {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.initLinkShape = ((_DUCCDiagramEvents_InitLinkShapeEventHandler)(System.Delegate.Combine(this.initLinkShape, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.initLinkShape = ((_DUCCDiagramEvents_InitLinkShapeEventHandler)(System.Delegate.Remove(this.initLinkShape, value)));
             }
         }
         
-        internal void RaiseOnOnSwitchOpen(object sender, _DUCCDiagramEvents_OnSwitchOpenEvent e) {
-            if ((this.onSwitchOpen != null)) {
-                this.onSwitchOpen(sender, e);
+        public event System.EventHandler DoShowProtDlgEvent {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.doShowProtDlgEvent = ((System.EventHandler)(System.Delegate.Combine(this.doShowProtDlgEvent, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.doShowProtDlgEvent = ((System.EventHandler)(System.Delegate.Remove(this.doShowProtDlgEvent, value)));
             }
         }
         
-        internal void RaiseOnDoEditSpotEvent(object sender, System.EventArgs e) {
-            if ((this.doEditSpotEvent != null)) {
-                this.doEditSpotEvent(sender, e);
+        public event _DUCCDiagramEvents_BeforeDrawToImageEventHandler BeforeDrawToImage {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.beforeDrawToImage = ((_DUCCDiagramEvents_BeforeDrawToImageEventHandler)(System.Delegate.Combine(this.beforeDrawToImage, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.beforeDrawToImage = ((_DUCCDiagramEvents_BeforeDrawToImageEventHandler)(System.Delegate.Remove(this.beforeDrawToImage, value)));
             }
         }
         
-        internal void RaiseOnSetModifiedFlagEvent(object sender, System.EventArgs e) {
-            if ((this.setModifiedFlagEvent != null)) {
-                this.setModifiedFlagEvent(sender, e);
+        public event _DUCCDiagramEvents_BeforeDoubleClickOnShapeEventHandler BeforeDoubleClickOnShape {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.beforeDoubleClickOnShape = ((_DUCCDiagramEvents_BeforeDoubleClickOnShapeEventHandler)(System.Delegate.Combine(this.beforeDoubleClickOnShape, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.beforeDoubleClickOnShape = ((_DUCCDiagramEvents_BeforeDoubleClickOnShapeEventHandler)(System.Delegate.Remove(this.beforeDoubleClickOnShape, value)));
             }
         }
         
-        internal void RaiseOnDoHitTest(object sender, _DUCCDiagramEvents_DoHitTestEvent e) {
-            if ((this.doHitTest != null)) {
-                this.doHitTest(sender, e);
+        public event _DUCCDiagramEvents_OnSwitchOpenEventHandler OnSwitchOpen {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.onSwitchOpen = ((_DUCCDiagramEvents_OnSwitchOpenEventHandler)(System.Delegate.Combine(this.onSwitchOpen, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.onSwitchOpen = ((_DUCCDiagramEvents_OnSwitchOpenEventHandler)(System.Delegate.Remove(this.onSwitchOpen, value)));
             }
         }
         
-        internal void RaiseOnDoHitTestPort(object sender, _DUCCDiagramEvents_DoHitTestPortEvent e) {
-            if ((this.doHitTestPort != null)) {
-                this.doHitTestPort(sender, e);
+        public event System.EventHandler DoEditSpotEvent {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.doEditSpotEvent = ((System.EventHandler)(System.Delegate.Combine(this.doEditSpotEvent, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.doEditSpotEvent = ((System.EventHandler)(System.Delegate.Remove(this.doEditSpotEvent, value)));
             }
         }
         
-        internal void RaiseOnDoOnPrepareDC(object sender, System.EventArgs e) {
-            if ((this.doOnPrepareDC != null)) {
-                this.doOnPrepareDC(sender, e);
+        public event System.EventHandler SetModifiedFlagEvent {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.setModifiedFlagEvent = ((System.EventHandler)(System.Delegate.Combine(this.setModifiedFlagEvent, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.setModifiedFlagEvent = ((System.EventHandler)(System.Delegate.Remove(this.setModifiedFlagEvent, value)));
             }
         }
         
-        internal void RaiseOnDoLButtonDown(object sender, _DUCCDiagramEvents_DoLButtonDownEvent e) {
-            if ((this.doLButtonDown != null)) {
-                this.doLButtonDown(sender, e);
+        /// <summary>
+        /// Hit-test handlers may run on every pointer query, so they should return quickly. With
+        /// several subscribers, any result that comes back through the delegate is decided by the
+        /// last one in the list.
+        /// </summary>
+        public event _DUCCDiagramEvents_DoHitTestEventHandler DoHitTest {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.doHitTest = ((_DUCCDiagramEvents_DoHitTestEventHandler)(System.Delegate.Combine(this.doHitTest, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.doHitTest = ((_DUCCDiagramEvents_DoHitTestEventHandler)(System.Delegate.Remove(this.doHitTest, value)));
             }
         }
         
-        internal void RaiseOnDoLButtonUp(object sender, _DUCCDiagramEvents_DoLButtonUpEvent e) {
-            if ((this.doLButtonUp != null)) {
-                this.doLButtonUp(sender, e);
+        public event _DUCCDiagramEvents_DoHitTestPortEventHandler DoHitTestPort {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.doHitTestPort = ((_DUCCDiagramEvents_DoHitTestPortEventHandler)(System.Delegate.Combine(this.doHitTestPort, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.doHitTestPort = ((_DUCCDiagramEvents_DoHitTestPortEventHandler)(System.Delegate.Remove(this.doHitTestPort, value)));
             }
         }
         
-        internal void RaiseOnDoLButtonDblClk(object sender, _DUCCDiagramEvents_DoLButtonDblClkEvent e) {
-            if ((this.doLButtonDblClk != null)) {
-                this.doLButtonDblClk(sender, e);
+        public event System.EventHandler DoOnPrepareDC {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.doOnPrepareDC = ((System.EventHandler)(System.Delegate.Combine(this.doOnPrepareDC, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.doOnPrepareDC = ((System.EventHandler)(System.Delegate.Remove(this.doOnPrepareDC, value)));
             }
         }
         
-        internal void RaiseOnDoMouseMove(object sender, _DUCCDiagramEvents_DoMouseMoveEvent e) {
-            if ((this.doMouseMove != null)) {
-                this.doMouseMove(sender, e);
+        public event _DUCCDiagramEvents_DoLButtonDownEventHandler DoLButtonDown {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.doLButtonDown = ((_DUCCDiagramEvents_DoLButtonDownEventHandler)(System.Delegate.Combine(this.doLButtonDown, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.doLButtonDown = ((_DUCCDiagramEvents_DoLButtonDownEventHandler)(System.Delegate.Remove(this.doLButtonDown, value)));
             }
         }
         
-        internal void RaiseOnDoRButtonDblClk(object sender, _DUCCDiagramEvents_DoRButtonDblClkEvent e) {
-            if ((this.doRButtonDblClk != null)) {
-                this.doRButtonDblClk(sender, e);
+        public event _DUCCDiagramEvents_DoLButtonUpEventHandler DoLButtonUp {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.doLButtonUp = ((_DUCCDiagramEvents_DoLButtonUpEventHandler)(System.Delegate.Combine(this.doLButtonUp, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.doLButtonUp = ((_DUCCDiagramEvents_DoLButtonUpEventHandler)(System.Delegate.Remove(this.doLButtonUp, value)));
             }
         }
         
-        internal void RaiseOnDoRButtonDown(object sender, _DUCCDiagramEvents_DoRButtonDownEvent e) {
-            if ((this.doRButtonDown != null)) {
-                this.doRButtonDown(sender, e);
+        public event _DUCCDiagramEvents_DoLButtonDblClkEventHandler DoLButtonDblClk {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.doLButtonDblClk = ((_DUCCDiagramEvents_DoLButtonDblClkEventHandler)(System.Delegate.Combine(this.doLButtonDblClk, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.doLButtonDblClk = ((_DUCCDiagramEvents_DoLButtonDblClkEventHandler)(System.Delegate.Remove(this.doLButtonDblClk, value)));
             }
         }
         
-        internal void RaiseOnDoRButtonUp(object sender, _DUCCDiagramEvents_DoRButtonUpEvent e) {
-            if ((this.doRButtonUp != null)) {
-                this.doRButtonUp(sender, e);
+        /// <summary>
+        /// Mouse-move handlers can fire very often. Handlers added twice also run twice, because
+        /// Combine does not remove duplicates.
+        /// </summary>
+        public event _DUCCDiagramEvents_DoMouseMoveEventHandler DoMouseMove {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.doMouseMove = ((_DUCCDiagramEvents_DoMouseMoveEventHandler)(System.Delegate.Combine(this.doMouseMove, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.doMouseMove = ((_DUCCDiagramEvents_DoMouseMoveEventHandler)(System.Delegate.Remove(this.doMouseMove, value)));
             }
         }
         
-        internal void RaiseOnDoSize(object sender, _DUCCDiagramEvents_DoSizeEvent e) {
-            if ((this.doSize != null)) {
-                this.doSize(sender, e);
+        public event _DUCCDiagramEvents_DoRButtonDblClkEventHandler DoRButtonDblClk {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.doRButtonDblClk = ((_DUCCDiagramEvents_DoRButtonDblClkEventHandler)(System.Delegate.Combine(this.doRButtonDblClk, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.doRButtonDblClk = ((_DUCCDiagramEvents_DoRButtonDblClkEventHandler)(System.Delegate.Remove(this.doRButtonDblClk, value)));
             }
         }
         
-        internal void RaiseOnDoContextMenu(object sender, _DUCCDiagramEvents_DoContextMenuEvent e) {
-            if ((this.doContextMenu != null)) {
-                this.doContextMenu(sender, e);
+        public event _DUCCDiagramEvents_DoRButtonDownEventHandler DoRButtonDown {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.doRButtonDown = ((_DUCCDiagramEvents_DoRButtonDownEventHandler)(System.Delegate.Combine(this.doRButtonDown, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.doRButtonDown = ((_DUCCDiagramEvents_DoRButtonDownEventHandler)(System.Delegate.Remove(this.doRButtonDown, value)));
+            }
+        }
+        
+        public event _DUCCDiagramEvents_DoRButtonUpEventHandler DoRButtonUp {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.doRButtonUp = ((_DUCCDiagramEvents_DoRButtonUpEventHandler)(System.Delegate.Combine(this.doRButtonUp, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.doRButtonUp = ((_DUCCDiagramEvents_DoRButtonUpEventHandler)(System.Delegate.Remove(this.doRButtonUp, value)));
+            }
+        }
+        
+        public event _DUCCDiagramEvents_DoSizeEventHandler DoSize {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.doSize = ((_DUCCDiagramEvents_DoSizeEventHandler)(System.Delegate.Combine(this.doSize, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.doSize = ((_DUCCDiagramEvents_DoSizeEventHandler)(System.Delegate.Remove(this.doSize, value)));
+            }
+        }
+        
+        public event _DUCCDiagramEvents_DoContextMenuEventHandler DoContextMenu {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add {
+                this.doContextMenu = ((_DUCCDiagramEvents_DoContextMenuEventHandler)(System.Delegate.Combine(this.doContextMenu, value)));
+            }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove {
+                this.doContextMenu = ((_DUCCDiagramEvents_DoContextMenuEventHandler)(System.Delegate.Remove(this.doContextMenu, value)));
             }
         }
     }
