@@ -64,7 +64,7 @@ Partial Class Form1
         Me.gridSetupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.shapeListToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.formatToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuEditSport = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuEditSpot = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuGroup = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuUngroup = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuMakeSubgraph = New System.Windows.Forms.ToolStripMenuItem()
@@ -72,9 +72,9 @@ Partial Class Form1
         Me.mnuRotateOrFlip = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuFreeRotate = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuRotateLeft = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuRotate = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuRotateRight = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuFlipHorizontal = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuFilpVertical = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuFlipVertical = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuOrder = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuBringToFront = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuSendToBackground = New System.Windows.Forms.ToolStripMenuItem()
@@ -395,16 +395,16 @@ Partial Class Form1
         '
         'formatToolStripMenuItem
         '
-        Me.formatToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuEditSport, Me.mnuGroup, Me.mnuUngroup, Me.mnuMakeSubgraph, Me.mnuUnMakeSubgraph, Me.mnuRotateOrFlip, Me.mnuOrder, Me.mnuAlign, Me.mnuMakeSameSize, Me.mnuCenterInForm, Me.mnuSpaceEvenly, Me.mnuNudge, Me.mnuTabOrder})
+        Me.formatToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuEditSpot, Me.mnuGroup, Me.mnuUngroup, Me.mnuMakeSubgraph, Me.mnuUnMakeSubgraph, Me.mnuRotateOrFlip, Me.mnuOrder, Me.mnuAlign, Me.mnuMakeSameSize, Me.mnuCenterInForm, Me.mnuSpaceEvenly, Me.mnuNudge, Me.mnuTabOrder})
         Me.formatToolStripMenuItem.Name = "formatToolStripMenuItem"
         Me.formatToolStripMenuItem.Size = New System.Drawing.Size(53, 20)
         Me.formatToolStripMenuItem.Text = "&Format"
         '
-        'mnuEditSport
+        'mnuEditSpot
         '
-        Me.mnuEditSport.Name = "mnuEditSport"
-        Me.mnuEditSport.Size = New System.Drawing.Size(160, 22)
-        Me.mnuEditSport.Text = "Edit S&port"
+        Me.mnuEditSpot.Name = "mnuEditSpot"
+        Me.mnuEditSpot.Size = New System.Drawing.Size(160, 22)
+        Me.mnuEditSpot.Text = "Edit S&port"
         '
         'mnuGroup
         '
@@ -432,7 +432,7 @@ Partial Class Form1
         '
         'mnuRotateOrFlip
         '
-        Me.mnuRotateOrFlip.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFreeRotate, Me.mnuRotateLeft, Me.mnuRotate, Me.mnuFlipHorizontal, Me.mnuFilpVertical})
+        Me.mnuRotateOrFlip.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFreeRotate, Me.mnuRotateLeft, Me.mnuRotateRight, Me.mnuFlipHorizontal, Me.mnuFlipVertical})
         Me.mnuRotateOrFlip.Name = "mnuRotateOrFlip"
         Me.mnuRotateOrFlip.Size = New System.Drawing.Size(160, 22)
         Me.mnuRotateOrFlip.Text = "Rotate or &Flip"
@@ -449,11 +449,11 @@ Partial Class Form1
         Me.mnuRotateLeft.Size = New System.Drawing.Size(160, 22)
         Me.mnuRotateLeft.Text = "Rotate &Left"
         '
-        'mnuRotate
+        'mnuRotateRight
         '
-        Me.mnuRotate.Name = "mnuRotate"
-        Me.mnuRotate.Size = New System.Drawing.Size(160, 22)
-        Me.mnuRotate.Text = "Rotate &Right"
+        Me.mnuRotateRight.Name = "mnuRotateRight"
+        Me.mnuRotateRight.Size = New System.Drawing.Size(160, 22)
+        Me.mnuRotateRight.Text = "Rotate &Right"
         '
         'mnuFlipHorizontal
         '
@@ -461,11 +461,11 @@ Partial Class Form1
         Me.mnuFlipHorizontal.Size = New System.Drawing.Size(160, 22)
         Me.mnuFlipHorizontal.Text = "Flip &Horizontal"
         '
-        'mnuFilpVertical
+        'mnuFlipVertical
         '
-        Me.mnuFilpVertical.Name = "mnuFilpVertical"
-        Me.mnuFilpVertical.Size = New System.Drawing.Size(160, 22)
-        Me.mnuFilpVertical.Text = "Filp &Vertical"
+        Me.mnuFlipVertical.Name = "mnuFlipVertical"
+        Me.mnuFlipVertical.Size = New System.Drawing.Size(160, 22)
+        Me.mnuFlipVertical.Text = "Filp &Vertical"
         '
         'mnuOrder
         '
@@ -835,7 +835,7 @@ Partial Class Form1
     Private WithEvents gridSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents shapeListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents formatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Private WithEvents mnuEditSport As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents mnuEditSpot As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents mnuGroup As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents mnuUngroup As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents mnuMakeSubgraph As System.Windows.Forms.ToolStripMenuItem
@@ -843,9 +843,9 @@ Partial Class Form1
     Private WithEvents mnuRotateOrFlip As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents mnuFreeRotate As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents mnuRotateLeft As System.Windows.Forms.ToolStripMenuItem
-    Private WithEvents mnuRotate As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents mnuRotateRight As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents mnuFlipHorizontal As System.Windows.Forms.ToolStripMenuItem
-    Private WithEvents mnuFilpVertical As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents mnuFlipVertical As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents mnuOrder As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents mnuBringToFront As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents mnuSendToBackground As System.Windows.Forms.ToolStripMenuItem

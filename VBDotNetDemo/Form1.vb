@@ -272,7 +272,7 @@ Public Class Form1
     End Sub
 
     ' 格式菜单
-    Private Sub mnuEditSport_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEditSport.Click
+    Private Sub mnuEditSpot_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEditSpot.Click
 
         Call m_Draw.DoEditSpot()
 
@@ -315,9 +315,8 @@ Public Class Form1
 
     End Sub
 
-    Private Sub mnuRotate_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRotate.Click
+    Private Sub mnuRotateRight_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRotateRight.Click
 
-        ' mnuRotate is the item captioned Rotate Right, hence DoRotateRight.
         Call m_Draw.DoRotateRight()
 
     End Sub
@@ -328,7 +327,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub mnuFilpVertical_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFilpVertical.Click
+    Private Sub mnuFlipVertical_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFlipVertical.Click
 
         Call m_Draw.DoFlipVert()
 
@@ -628,7 +627,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub menuStrip1_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles menuStrip.ItemClicked
+    Private Sub menuStrip_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles menuStrip.ItemClicked
 
     End Sub
 

@@ -136,9 +136,9 @@ Public Class Form1Tests
 
         Dim rect = Shapes("rect").Single()
         Dim ellipse = Shapes("ellipse").Single()
-        Click("mnuRotate")
+        Click("mnuRotateRight")
         Assert.Equal(New Rectangle(30, 110, 80, 100), rect.Bounds)
-        Click("mnuRotateLeft", "mnuFlipHorizontal", "mnuFilpVertical", "mnuFreeRotate")
+        Click("mnuRotateLeft", "mnuFlipHorizontal", "mnuFlipVertical", "mnuFreeRotate")
         Assert.Equal(New Rectangle(20, 120, 100, 80), rect.Bounds)
         Assert.True(rect.FlipH AndAlso rect.FlipV)
 
@@ -161,7 +161,7 @@ Public Class Form1Tests
 
         Click("mnuAddRect", "mnuSelectAll", "mnuSpaceAcross", "mnuAlignCenter", "mnuAlignRight", "mnuAlignTop",
               "mnuAlignMiddle", "mnuBoth", "mnuCenterInFormVertical", "mnuSpaceDown", "mnuNudgeLeft", "mnuNudgeTop",
-              "mnuBringForward", "mnuSendBackward", "mnuTabOrder", "mnuEditSport")
+              "mnuBringForward", "mnuSendBackward", "mnuTabOrder", "mnuEditSpot")
         Assert.Equal("DoEditSpot", control.LastCall)
     End Sub
 
