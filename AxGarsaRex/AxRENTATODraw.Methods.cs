@@ -33,8 +33,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("AddBoxShape", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.AddBoxShape(xPos, yPos, szWidth, szHeight, strCaption);
-            return retVal;
+            return this.ocx.AddBoxShape(xPos, yPos, szWidth, szHeight, strCaption);
         }
 
         public virtual int GetShapeType(int shape)
@@ -43,8 +42,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetShapeType", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.GetShapeType(shape);
-            return retVal;
+            return this.ocx.GetShapeType(shape);
         }
 
         public virtual string GetCurrentText(int shape)
@@ -54,8 +52,7 @@ namespace AxGarsaRex
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetCurrentText", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // The text is returned without modification. Use SetCurrentText to change it.
-            string retVal = this.ocx.GetCurrentText(shape);
-            return retVal;
+            return this.ocx.GetCurrentText(shape);
         }
 
         public virtual void SetCurrentText(int shape, string sText)
@@ -73,8 +70,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("IsEFormShape", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.IsEFormShape(shape);
-            return retVal;
+            return this.ocx.IsEFormShape(shape);
         }
 
         public virtual int GetEFormFocusShape()
@@ -83,8 +79,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetEFormFocusShape", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.GetEFormFocusShape();
-            return retVal;
+            return this.ocx.GetEFormFocusShape();
         }
 
         public virtual short GetTabShapePageCount(int tableshape)
@@ -95,8 +90,7 @@ namespace AxGarsaRex
             }
             // The page count comes back as a short. Page indexes passed to SetTabShapeActivePage
             // are also short, which keeps the two within the same range.
-            short retVal = this.ocx.GetTabShapePageCount(tableshape);
-            return retVal;
+            return this.ocx.GetTabShapePageCount(tableshape);
         }
 
         public virtual void SetTabShapeActivePage(int tableshape, short newactivepage)
@@ -172,8 +166,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetRunTimeInputText", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.GetRunTimeInputText();
-            return retVal;
+            return this.ocx.GetRunTimeInputText();
         }
 
         public virtual void SetFocusOnShape(int shape)
@@ -194,8 +187,7 @@ namespace AxGarsaRex
             // hBlob is passed as a plain int handle. This wrapper does no checking or conversion,
             // so the caller must supply a handle the control accepts, together with the matching
             // lReservedBytes.
-            bool retVal = this.ocx.ReadFromBlob(hBlob, lReservedBytes);
-            return retVal;
+            return this.ocx.ReadFromBlob(hBlob, lReservedBytes);
         }
 
         public virtual bool WriteToBlob(ref int phBlob, int lReservedBytes)
@@ -207,8 +199,7 @@ namespace AxGarsaRex
             // phBlob is passed by reference, so the control can overwrite the caller's variable
             // with the handle it writes to. The bool result is the only success signal this
             // wrapper returns. Read phBlob only after checking it.
-            bool retVal = this.ocx.WriteToBlob(ref phBlob, lReservedBytes);
-            return retVal;
+            return this.ocx.WriteToBlob(ref phBlob, lReservedBytes);
         }
 
         public virtual bool LoadXdgFromFile(string lpszFileName)
@@ -219,8 +210,7 @@ namespace AxGarsaRex
             }
             // Failure to load is reported only through the false return value. No exception is
             // raised for it here.
-            bool retVal = this.ocx.LoadXdgFromFile(lpszFileName);
-            return retVal;
+            return this.ocx.LoadXdgFromFile(lpszFileName);
         }
 
         public virtual void SaveToXdgFile(string lpszFileName)
@@ -243,8 +233,7 @@ namespace AxGarsaRex
             // Each of the three FindShapeWithKey variants searches by a different key slot: 1, 2
             // or 3. A key stored in one slot is looked up through the variant with the same
             // number.
-            int retVal = this.ocx.FindShapeWithKey1(strKey);
-            return retVal;
+            return this.ocx.FindShapeWithKey1(strKey);
         }
 
         public virtual int FindShapeWithKey2(string strKey)
@@ -253,8 +242,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("FindShapeWithKey2", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.FindShapeWithKey2(strKey);
-            return retVal;
+            return this.ocx.FindShapeWithKey2(strKey);
         }
 
         public virtual int FindShapeWithKey3(string strKey)
@@ -263,8 +251,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("FindShapeWithKey3", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.FindShapeWithKey3(strKey);
-            return retVal;
+            return this.ocx.FindShapeWithKey3(strKey);
         }
 
         public virtual int FindShapeWithKeyInComp1(int compshape, string strKey)
@@ -275,8 +262,7 @@ namespace AxGarsaRex
             }
             // This is the same search as FindShapeWithKey1, but limited to the shape whose handle
             // is given as compshape.
-            int retVal = this.ocx.FindShapeWithKeyInComp1(compshape, strKey);
-            return retVal;
+            return this.ocx.FindShapeWithKeyInComp1(compshape, strKey);
         }
 
         public virtual int FindShapeWithKeyInComp2(int compshape, string strKey)
@@ -285,8 +271,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("FindShapeWithKeyInComp2", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.FindShapeWithKeyInComp2(compshape, strKey);
-            return retVal;
+            return this.ocx.FindShapeWithKeyInComp2(compshape, strKey);
         }
 
         public virtual int FindShapeWithKeyInComp3(int compshape, string strKey)
@@ -295,8 +280,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("FindShapeWithKeyInComp3", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.FindShapeWithKeyInComp3(compshape, strKey);
-            return retVal;
+            return this.ocx.FindShapeWithKeyInComp3(compshape, strKey);
         }
 
         /// <summary>
@@ -366,8 +350,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("AddShapeWithoutUndo", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.AddShapeWithoutUndo(shape);
-            return retVal;
+            return this.ocx.AddShapeWithoutUndo(shape);
         }
 
         public virtual int GetCanvasWidth2()
@@ -376,8 +359,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetCanvasWidth2", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.GetCanvasWidth2();
-            return retVal;
+            return this.ocx.GetCanvasWidth2();
         }
 
         public virtual int GetCanvasHeight2()
@@ -386,8 +368,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetCanvasHeight2", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.GetCanvasHeight2();
-            return retVal;
+            return this.ocx.GetCanvasHeight2();
         }
 
         public virtual bool LoadNewTrsFile(string strTrsFile)
@@ -398,8 +379,7 @@ namespace AxGarsaRex
             }
             // A false result from the control is returned as is and is not turned into an
             // exception. Callers must check it before relying on the loaded data.
-            bool retVal = this.ocx.LoadNewTrsFile(strTrsFile);
-            return retVal;
+            return this.ocx.LoadNewTrsFile(strTrsFile);
         }
 
         /// <summary>
@@ -412,8 +392,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("AddShapeByTrs", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.AddShapeByTrs(x, y, nWidth, nHeight, strKey1);
-            return retVal;
+            return this.ocx.AddShapeByTrs(x, y, nWidth, nHeight, strKey1);
         }
 
         public virtual void ShowPortPinName(bool bShow)
@@ -463,8 +442,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("IsAllowBendFree", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.IsAllowBendFree();
-            return retVal;
+            return this.ocx.IsAllowBendFree();
         }
 
         public virtual short GetSubPathCount(int pathshape)
@@ -473,8 +451,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetSubPathCount", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal = this.ocx.GetSubPathCount(pathshape);
-            return retVal;
+            return this.ocx.GetSubPathCount(pathshape);
         }
 
         public virtual short GetPointCountSubPath(int pathshape, short segment)
@@ -484,8 +461,7 @@ namespace AxGarsaRex
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetPointCountSubPath", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // segment is a short index within the range reported by GetSubPathCount.
-            short retVal = this.ocx.GetPointCountSubPath(pathshape, segment);
-            return retVal;
+            return this.ocx.GetPointCountSubPath(pathshape, segment);
         }
 
         public virtual short GetSegmentType(int pathshape, short segment, short ptIndex)
@@ -496,8 +472,7 @@ namespace AxGarsaRex
             }
             // segment and ptIndex are short indexes, bounded by GetSubPathCount and
             // GetPointCountSubPath respectively.
-            short retVal = this.ocx.GetSegmentType(pathshape, segment, ptIndex);
-            return retVal;
+            return this.ocx.GetSegmentType(pathshape, segment, ptIndex);
         }
 
         public virtual void SelectNewShape(int shape)
@@ -533,11 +508,8 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("ConvertToMapLog", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            // The cast to double is applied to a value that is already double, so it leaves the
-            // value unchanged. nUnit is a short, so callers holding an int unit code must narrow
-            // it first.
-            double retVal = ((double)(this.ocx.ConvertToMapLog(dConvertValue, nUnit, bVert)));
-            return retVal;
+            // nUnit is a short, so callers holding an int unit code must narrow it first.
+            return this.ocx.ConvertToMapLog(dConvertValue, nUnit, bVert);
         }
 
         public virtual void SetCanvasSize(int szWidthPt, int szHeightPt)
@@ -557,8 +529,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetGaugeCurrentValue", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            double retVal = ((double)(this.ocx.GetGaugeCurrentValue(shape)));
-            return retVal;
+            return this.ocx.GetGaugeCurrentValue(shape);
         }
 
         public virtual void SetGaugeCurrentValue(int shape, double dValue)
@@ -577,8 +548,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetCurrentValue", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            double retVal = ((double)(this.ocx.GetCurrentValue(shape)));
-            return retVal;
+            return this.ocx.GetCurrentValue(shape);
         }
 
         public virtual void SetCurrentValue(int shape, double dValue)
@@ -598,8 +568,7 @@ namespace AxGarsaRex
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("ExportToBitmapFile", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // The bool from the control is the only success indicator for the export.
-            bool retVal = this.ocx.ExportToBitmapFile(lpszFile);
-            return retVal;
+            return this.ocx.ExportToBitmapFile(lpszFile);
         }
 
         public virtual double GetZoomXScale()
@@ -609,8 +578,7 @@ namespace AxGarsaRex
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetZoomXScale", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // The X and Y zoom factors are read separately, so they can differ from each other.
-            double retVal = ((double)(this.ocx.GetZoomXScale()));
-            return retVal;
+            return this.ocx.GetZoomXScale();
         }
 
         public virtual double GetZoomYScale()
@@ -619,8 +587,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetZoomYScale", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            double retVal = ((double)(this.ocx.GetZoomYScale()));
-            return retVal;
+            return this.ocx.GetZoomYScale();
         }
 
         public virtual double GetUIScale()
@@ -629,8 +596,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetUIScale", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            double retVal = ((double)(this.ocx.GetUIScale()));
-            return retVal;
+            return this.ocx.GetUIScale();
         }
 
         public virtual int GetUIUnit()
@@ -639,8 +605,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetUIUnit", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.GetUIUnit();
-            return retVal;
+            return this.ocx.GetUIUnit();
         }
 
         public virtual int GetShapeID(int shape)
@@ -649,8 +614,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetShapeID", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.GetShapeID(shape);
-            return retVal;
+            return this.ocx.GetShapeID(shape);
         }
 
         public virtual void SetShapeID(int shape, int iD)
@@ -671,8 +635,7 @@ namespace AxGarsaRex
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("FindShapeByID", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // This looks shapes up by the value set through SetShapeID, not by the handle itself.
-            int retVal = this.ocx.FindShapeByID(nId);
-            return retVal;
+            return this.ocx.FindShapeByID(nId);
         }
 
         /// <summary>
@@ -686,8 +649,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("ConnectShapeWithPorts", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.ConnectShapeWithPorts(node1, node2, node1portkey, node2portkey, nLinkStyle, nArrowStyle);
-            return retVal;
+            return this.ocx.ConnectShapeWithPorts(node1, node2, node1portkey, node2portkey, nLinkStyle, nArrowStyle);
         }
 
         /// <summary>
@@ -703,8 +665,7 @@ namespace AxGarsaRex
             }
             // The returned object is a COM reference. Its lifetime is managed through the interop
             // layer, not by this class.
-            GarsaRex.shape retVal = this.ocx.Convert(shape);
-            return retVal;
+            return this.ocx.Convert(shape);
         }
 
         public virtual void LockUpdate(bool bLock)
@@ -724,8 +685,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("IsLockUpdate", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.IsLockUpdate();
-            return retVal;
+            return this.ocx.IsLockUpdate();
         }
 
         /// <summary>
@@ -739,8 +699,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("ConvertToGroup", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            GarsaRex.TXDGroupShape retVal = this.ocx.ConvertToGroup(shape);
-            return retVal;
+            return this.ocx.ConvertToGroup(shape);
         }
 
         /// <summary>
@@ -753,8 +712,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("ConvertToLink", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            GarsaRex.XDLinkShape retVal = this.ocx.ConvertToLink(shape);
-            return retVal;
+            return this.ocx.ConvertToLink(shape);
         }
 
         /// <summary>
@@ -767,8 +725,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("ConvertToPortsShape", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            GarsaRex.TXDPortsShape retVal = this.ocx.ConvertToPortsShape(shape);
-            return retVal;
+            return this.ocx.ConvertToPortsShape(shape);
         }
 
         /// <summary>
@@ -781,8 +738,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("ConvertToPortShape", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            GarsaRex.TXDPortShape retVal = this.ocx.ConvertToPortShape(shape);
-            return retVal;
+            return this.ocx.ConvertToPortShape(shape);
         }
 
         /// <summary>
@@ -795,8 +751,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("ConvertToEFormShape", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            GarsaRex.TXDEFormShape retVal = this.ocx.ConvertToEFormShape(shape);
-            return retVal;
+            return this.ocx.ConvertToEFormShape(shape);
         }
 
         /// <summary>
@@ -827,8 +782,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("IsFreeFormDrawing", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.IsFreeFormDrawing();
-            return retVal;
+            return this.ocx.IsFreeFormDrawing();
         }
 
         public virtual bool IsEnableSnapDynGrid()
@@ -837,8 +791,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("IsEnableSnapDynGrid", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.IsEnableSnapDynGrid();
-            return retVal;
+            return this.ocx.IsEnableSnapDynGrid();
         }
 
         public virtual void EnableSnapDynGrid(bool bEnable)
@@ -865,8 +818,7 @@ namespace AxGarsaRex
             {
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("IsEnableSnapAidLine", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.IsEnableSnapAidLine();
-            return retVal;
+            return this.ocx.IsEnableSnapAidLine();
         }
 
         public virtual void ShowColorThemeDlg()
@@ -924,8 +876,7 @@ namespace AxGarsaRex
                 throw new global::System.Windows.Forms.AxHost.InvalidActiveXStateException("GetShapeShowLabelAtFirst", global::System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // This is the getter paired with SetShapeShowLabelAtFirst below.
-            bool retVal = this.ocx.GetShapeShowLabelAtFirst(shape);
-            return retVal;
+            return this.ocx.GetShapeShowLabelAtFirst(shape);
         }
 
         public virtual void SetShapeShowLabelAtFirst(int shape, bool bShow)

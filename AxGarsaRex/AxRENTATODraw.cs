@@ -103,8 +103,7 @@ namespace AxGarsaRex {
             }
             // The returned printer name comes straight from the component and is passed on
             // unchanged. Callers should not assume it is non-empty.
-            string retVal = this.ocx.myGetDefaultPrinter();
-            return retVal;
+            return this.ocx.myGetDefaultPrinter();
         }
         
         public virtual void PrintDirect() {
@@ -129,8 +128,7 @@ namespace AxGarsaRex {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ToolboxLoadfile", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.ToolboxLoadfile(strFile);
-            return retVal;
+            return this.ocx.ToolboxLoadfile(strFile);
         }
         
         public virtual void HideCanvasBorder() {
@@ -187,16 +185,14 @@ namespace AxGarsaRex {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("CurrentPage", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            GarsaRex.Page retVal = this.ocx.CurrentPage();
-            return retVal;
+            return this.ocx.CurrentPage();
         }
         
         public virtual GarsaRex.Window CurrentWindow() {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("CurrentWindow", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            GarsaRex.Window retVal = this.ocx.CurrentWindow();
-            return retVal;
+            return this.ocx.CurrentWindow();
         }
         
         public virtual void AboutBox() {
@@ -214,8 +210,7 @@ namespace AxGarsaRex {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetHandle", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.GetHandle();
-            return retVal;
+            return this.ocx.GetHandle();
         }
         
         /// <summary>
@@ -226,16 +221,14 @@ namespace AxGarsaRex {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetMgrPageCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.GetMgrPageCount();
-            return retVal;
+            return this.ocx.GetMgrPageCount();
         }
         
         public virtual int GetMgrCurrentPageIndex() {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetMgrCurrentPageIndex", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.GetMgrCurrentPageIndex();
-            return retVal;
+            return this.ocx.GetMgrCurrentPageIndex();
         }
         
         public virtual void ClearAllMgrPages() {
@@ -253,8 +246,7 @@ namespace AxGarsaRex {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetMrgPagePtr", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.GetMrgPagePtr(index);
-            return retVal;
+            return this.ocx.GetMrgPagePtr(index);
         }
         
         /// <summary>
@@ -265,8 +257,7 @@ namespace AxGarsaRex {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FindMgrModelCaption", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.FindMgrModelCaption(caption);
-            return retVal;
+            return this.ocx.FindMgrModelCaption(caption);
         }
         
         /// <summary>
@@ -277,24 +268,21 @@ namespace AxGarsaRex {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SaveDocument", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.SaveDocument(lpszFileName);
-            return retVal;
+            return this.ocx.SaveDocument(lpszFileName);
         }
         
         public virtual bool OpenDocument(string lpszFileName) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("OpenDocument", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.OpenDocument(lpszFileName);
-            return retVal;
+            return this.ocx.OpenDocument(lpszFileName);
         }
         
         public virtual bool OpenTemplateFile(string lpszFileName) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("OpenTemplateFile", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.OpenTemplateFile(lpszFileName);
-            return retVal;
+            return this.ocx.OpenTemplateFile(lpszFileName);
         }
         
         /// <summary>
@@ -305,8 +293,7 @@ namespace AxGarsaRex {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ShowTemplateDlg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.ShowTemplateDlg();
-            return retVal;
+            return this.ocx.ShowTemplateDlg();
         }
         
         /// <summary>
@@ -317,8 +304,7 @@ namespace AxGarsaRex {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SaveAsTemplateFile", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.SaveAsTemplateFile();
-            return retVal;
+            return this.ocx.SaveAsTemplateFile();
         }
         
         public virtual void ChangeOptions() {

@@ -146,8 +146,7 @@ namespace AxSolsaDex {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetDesignMode", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.GetDesignMode();
-            return retVal;
+            return this.ocx.GetDesignMode();
         }
         
         public virtual void SetDesignMode(bool bMode) {
@@ -161,8 +160,7 @@ namespace AxSolsaDex {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("IsToolBoxVisible", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.IsToolBoxVisible();
-            return retVal;
+            return this.ocx.IsToolBoxVisible();
         }
         
         public virtual void ShowToolBoxWindow(bool bShow) {
@@ -232,8 +230,7 @@ namespace AxSolsaDex {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetShowGrid", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.GetShowGrid();
-            return retVal;
+            return this.ocx.GetShowGrid();
         }
         
         public virtual void SetShowGrid(bool bGrid) {
@@ -569,16 +566,14 @@ namespace AxSolsaDex {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddSimplePathShape", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.AddSimplePathShape(xStart, yStart, xEnd, yEnd, nType);
-            return retVal;
+            return this.ocx.AddSimplePathShape(xStart, yStart, xEnd, yEnd, nType);
         }
         
         public virtual int AddShapeByType(int nType, int xLeft, int yTop, int xRight, int yBottom, string lpszFileName) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddShapeByType", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.AddShapeByType(nType, xLeft, yTop, xRight, yBottom, lpszFileName);
-            return retVal;
+            return this.ocx.AddShapeByType(nType, xLeft, yTop, xRight, yBottom, lpszFileName);
         }
         
         public virtual void MPreparePtAry() {
@@ -599,40 +594,35 @@ namespace AxSolsaDex {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddPolylineShape", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.AddPolylineShape(strCaption);
-            return retVal;
+            return this.ocx.AddPolylineShape(strCaption);
         }
         
         public virtual int AddRectShape(int xLeft, int xTop, int xRight, int xBottom, string lpszCaption) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddRectShape", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.AddRectShape(xLeft, xTop, xRight, xBottom, lpszCaption);
-            return retVal;
+            return this.ocx.AddRectShape(xLeft, xTop, xRight, xBottom, lpszCaption);
         }
         
         public virtual int AddDefaultPort(int portsshape, double xScale, double yScale) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddDefaultPort", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.AddDefaultPort(portsshape, xScale, yScale);
-            return retVal;
+            return this.ocx.AddDefaultPort(portsshape, xScale, yScale);
         }
         
         public virtual int AddEllipseShape(int xLeft, int xTop, int xRight, int xBottom, string lpszCaption) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddEllipseShape", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.AddEllipseShape(xLeft, xTop, xRight, xBottom, lpszCaption);
-            return retVal;
+            return this.ocx.AddEllipseShape(xLeft, xTop, xRight, xBottom, lpszCaption);
         }
         
         public virtual int ConnectWithTwoPorts(int portFirst, int portSecond) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ConnectWithTwoPorts", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.ConnectWithTwoPorts(portFirst, portSecond);
-            return retVal;
+            return this.ocx.ConnectWithTwoPorts(portFirst, portSecond);
         }
         
         public virtual void ChangeSingleShapeColorProp(int shape, int crValue, int nPropID) {

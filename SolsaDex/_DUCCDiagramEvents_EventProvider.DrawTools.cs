@@ -72,7 +72,7 @@ namespace SolsaDex {
                             // delegate for the same method and target still matches. Sinks
                             // registered for other events have this field null and are skipped.
                             if (((sinkHelper.m_DoShowFillDlgDelegate != null) 
-                                        && (sinkHelper.m_DoShowFillDlgDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoShowFillDlgDelegate.Equals(handler)))
                             {
                                 // Only the first match is removed. A handler added twice has two
                                 // sinks and two cookies and needs two removals.
@@ -171,7 +171,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoShowShadowDlgDelegate != null) 
-                                        && (sinkHelper.m_DoShowShadowDlgDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoShowShadowDlgDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -243,7 +243,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoShowEventDlgDelegate != null) 
-                                        && (sinkHelper.m_DoShowEventDlgDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoShowEventDlgDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -313,7 +313,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoShowCustomDlgDelegate != null) 
-                                        && (sinkHelper.m_DoShowCustomDlgDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoShowCustomDlgDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -383,7 +383,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoDrawSelectDelegate != null) 
-                                        && (sinkHelper.m_DoDrawSelectDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoDrawSelectDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -452,7 +452,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoDrawLineDelegate != null) 
-                                        && (sinkHelper.m_DoDrawLineDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoDrawLineDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -521,7 +521,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoDrawArrowLineDelegate != null) 
-                                        && (sinkHelper.m_DoDrawArrowLineDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoDrawArrowLineDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -590,7 +590,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoDrawCrossLineDelegate != null) 
-                                        && (sinkHelper.m_DoDrawCrossLineDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoDrawCrossLineDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -660,7 +660,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoDrawArrowBezierLineDelegate != null) 
-                                        && (sinkHelper.m_DoDrawArrowBezierLineDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoDrawArrowBezierLineDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -729,7 +729,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoDrawDimLineDelegate != null) 
-                                        && (sinkHelper.m_DoDrawDimLineDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoDrawDimLineDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -798,7 +798,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoDrawFreeLineDelegate != null) 
-                                        && (sinkHelper.m_DoDrawFreeLineDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoDrawFreeLineDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -867,7 +867,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoDrawFreeCloseLineDelegate != null) 
-                                        && (sinkHelper.m_DoDrawFreeCloseLineDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoDrawFreeCloseLineDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -936,7 +936,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoDrawPolyLineDelegate != null) 
-                                        && (sinkHelper.m_DoDrawPolyLineDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoDrawPolyLineDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -1005,7 +1005,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoDrawPolygonDelegate != null) 
-                                        && (sinkHelper.m_DoDrawPolygonDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoDrawPolygonDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -1074,7 +1074,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoDrawEllipseDelegate != null) 
-                                        && (sinkHelper.m_DoDrawEllipseDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoDrawEllipseDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -1142,7 +1142,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoDrawRectangleDelegate != null) 
-                                        && (sinkHelper.m_DoDrawRectangleDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoDrawRectangleDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -1211,7 +1211,7 @@ namespace SolsaDex {
                         {
                             SolsaDex._DUCCDiagramEvents_SinkHelper sinkHelper = ((SolsaDex._DUCCDiagramEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                             if (((sinkHelper.m_DoDrawRoundRectDelegate != null) 
-                                        && (sinkHelper.m_DoDrawRoundRectDelegate.Equals(handler) == true)))
+                                        && sinkHelper.m_DoDrawRoundRectDelegate.Equals(handler)))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);

@@ -26,9 +26,8 @@ namespace SolsaDex {
                         // target and method, so a new delegate over the same method still matches.
                         // Only the first match is removed, so a handler added twice needs two
                         // removes.
-                        if ((((aHelper.m_DoReadDataDelegate != null) 
-                                    && aHelper.m_DoReadDataDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoReadDataDelegate != null) 
+                                    && aHelper.m_DoReadDataDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             // The cookie saved at Advise time is the only handle that ends this
                             // helper's connection.
@@ -109,9 +108,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoWriteDataDelegate != null) 
-                                    && aHelper.m_DoWriteDataDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoWriteDataDelegate != null) 
+                                    && aHelper.m_DoWriteDataDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {
@@ -163,9 +161,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoExportDelegate != null) 
-                                    && aHelper.m_DoExportDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoExportDelegate != null) 
+                                    && aHelper.m_DoExportDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {
@@ -217,9 +214,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoUndoDelegate != null) 
-                                    && aHelper.m_DoUndoDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoUndoDelegate != null) 
+                                    && aHelper.m_DoUndoDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {
@@ -271,9 +267,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoRedoDelegate != null) 
-                                    && aHelper.m_DoRedoDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoRedoDelegate != null) 
+                                    && aHelper.m_DoRedoDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {
@@ -324,9 +319,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoCutDelegate != null) 
-                                    && aHelper.m_DoCutDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoCutDelegate != null) 
+                                    && aHelper.m_DoCutDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {
@@ -377,9 +371,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoCopyDelegate != null) 
-                                    && aHelper.m_DoCopyDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoCopyDelegate != null) 
+                                    && aHelper.m_DoCopyDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {
@@ -431,9 +424,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoPasteDelegate != null) 
-                                    && aHelper.m_DoPasteDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoPasteDelegate != null) 
+                                    && aHelper.m_DoPasteDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {
@@ -485,9 +477,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoClearDelegate != null) 
-                                    && aHelper.m_DoClearDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoClearDelegate != null) 
+                                    && aHelper.m_DoClearDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {
@@ -538,9 +529,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoClearAllDelegate != null) 
-                                    && aHelper.m_DoClearAllDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoClearAllDelegate != null) 
+                                    && aHelper.m_DoClearAllDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {
@@ -591,9 +581,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoSelectAllDelegate != null) 
-                                    && aHelper.m_DoSelectAllDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoSelectAllDelegate != null) 
+                                    && aHelper.m_DoSelectAllDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {
@@ -644,9 +633,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoSetShowGridDelegate != null) 
-                                    && aHelper.m_DoSetShowGridDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoSetShowGridDelegate != null) 
+                                    && aHelper.m_DoSetShowGridDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {
@@ -697,9 +685,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoGridPropChangeDelegate != null) 
-                                    && aHelper.m_DoGridPropChangeDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoGridPropChangeDelegate != null) 
+                                    && aHelper.m_DoGridPropChangeDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {
@@ -750,9 +737,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoSetDesignModeDelegate != null) 
-                                    && aHelper.m_DoSetDesignModeDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoSetDesignModeDelegate != null) 
+                                    && aHelper.m_DoSetDesignModeDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {
@@ -803,9 +789,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoSetSnapToGridDelegate != null) 
-                                    && aHelper.m_DoSetSnapToGridDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoSetSnapToGridDelegate != null) 
+                                    && aHelper.m_DoSetSnapToGridDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {
@@ -856,9 +841,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoSetGlueToHandleDelegate != null) 
-                                    && aHelper.m_DoSetGlueToHandleDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoSetGlueToHandleDelegate != null) 
+                                    && aHelper.m_DoSetGlueToHandleDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {
@@ -910,9 +894,8 @@ namespace SolsaDex {
                     int n = m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < n); i = (i + 1)) {
                         _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if ((((aHelper.m_DoSetShowPortDelegate != null) 
-                                    && aHelper.m_DoSetShowPortDelegate.Equals(a)) 
-                                    == true)) {
+                        if (((aHelper.m_DoSetShowPortDelegate != null) 
+                                    && aHelper.m_DoSetShowPortDelegate.Equals(a))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
                             if ((n > 1)) {

@@ -48,7 +48,7 @@ internal sealed partial class _DUCCDiagramEvents_EventProvider : _DUCCDiagramEve
         // The Guid(byte[]) constructor needs exactly 16 bytes. Any change to the array also
         // changes which connection point is requested.
         this.m_ConnectionPointContainer.FindConnectionPoint(ref tempGuid, out tempConnectionPoint);
-        this.m_ConnectionPoint = ((System.Runtime.InteropServices.ComTypes.IConnectionPoint)(tempConnectionPoint));
+        this.m_ConnectionPoint = tempConnectionPoint;
         // The list is created only here, so after every successful Init the helper list and the
         // connection point are non-null together.
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
