@@ -9,7 +9,7 @@ namespace SolsaDex {
         /// that helper was the last one for any event, the connection point is released as well.
         /// Does nothing if no list exists or nothing matches, including for a null handler.
         /// </summary>
-        public void remove_DoReadData(_DUCCDiagramEvents_DoReadDataEventHandler a) {
+        public void remove_DoReadData(_DUCCDiagramEvents_DoReadDataEventHandler handler) {
             // Locks this provider instance, so adds and removes for every event here run one at a
             // time. Outside code that locks the same object contends with them.
             System.Threading.Monitor.Enter(this);
@@ -18,24 +18,24 @@ namespace SolsaDex {
                     // Count is read once. That holds only because every path that calls RemoveAt
                     // leaves the loop straight after, so the stale count is never used to index
                     // the list.
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                         // Each helper holds exactly one delegate, so helpers attached for other
                         // events have this field null and are skipped. Delegate equality compares
                         // target and method, so a new delegate over the same method still matches.
                         // Only the first match is removed, so a handler added twice needs two
                         // removes.
-                        if (((aHelper.m_DoReadDataDelegate != null) 
-                                    && aHelper.m_DoReadDataDelegate.Equals(a))) {
+                        if (((sinkHelper.m_DoReadDataDelegate != null) 
+                                    && sinkHelper.m_DoReadDataDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             // The cookie saved at Advise time is the only handle that ends this
                             // helper's connection.
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            // n still holds the count from before RemoveAt, so n > 1 means at
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            // count still holds the length from before RemoveAt, so count > 1 means at
                             // least one other helper, for this or any other event, is still
                             // advised and the shared connection point must stay.
-                            if ((n > 1)) {
+                            if ((count > 1)) {
                                 break;
                             }
                             // Reached only when the removed helper was the sole entry, so nothing
@@ -63,7 +63,7 @@ namespace SolsaDex {
         /// connection point. Each call adds one helper, so adding the same handler twice gives two
         /// registrations.
         /// </summary>
-        public void add_DoWriteData(_DUCCDiagramEvents_DoWriteDataEventHandler a) {
+        public void add_DoWriteData(_DUCCDiagramEvents_DoWriteDataEventHandler handler) {
             // Same lock as every add and remove here, so a concurrent remove cannot null
             // m_ConnectionPoint between the null check and Advise.
             System.Threading.Monitor.Enter(this);
@@ -76,19 +76,19 @@ namespace SolsaDex {
                 }
                 // A separate helper per handler lets each one be unadvised on its own through its
                 // cookie.
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
                 // If Advise throws, the helper never reaches the list and the finally block still
                 // releases the lock.
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
                 // Kept on the helper because remove passes it back to Unadvise.
-                aSinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_dwCookie = cookie;
                 // Only this one delegate field is set. Remove matches on it, and the other removes
                 // skip this helper.
-                aSinkHelper.m_DoWriteDataDelegate = a;
+                sinkHelper.m_DoWriteDataDelegate = handler;
                 // Added only after Advise returned, so every listed helper holds a cookie from a
                 // completed Advise.
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 // Released in finally so an exception from Init or Advise does not leave the
@@ -101,18 +101,18 @@ namespace SolsaDex {
         /// Detaches one DoWriteData handler. It follows the same steps as remove_DoReadData, and
         /// the connection point is released only when no helper of any event remains.
         /// </summary>
-        public void remove_DoWriteData(_DUCCDiagramEvents_DoWriteDataEventHandler a) {
+        public void remove_DoWriteData(_DUCCDiagramEvents_DoWriteDataEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoWriteDataDelegate != null) 
-                                    && aHelper.m_DoWriteDataDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoWriteDataDelegate != null) 
+                                    && sinkHelper.m_DoWriteDataDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -132,18 +132,18 @@ namespace SolsaDex {
         /// Attaches a DoExport handler with its own helper and cookie, connecting first if nothing
         /// is connected.
         /// </summary>
-        public void add_DoExport(_DUCCDiagramEvents_DoExportEventHandler a) {
+        public void add_DoExport(_DUCCDiagramEvents_DoExportEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoExportDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoExportDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -154,18 +154,18 @@ namespace SolsaDex {
         /// Detaches the first helper whose DoExport delegate equals the handler. Helpers for other
         /// events keep the connection alive.
         /// </summary>
-        public void remove_DoExport(_DUCCDiagramEvents_DoExportEventHandler a) {
+        public void remove_DoExport(_DUCCDiagramEvents_DoExportEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoExportDelegate != null) 
-                                    && aHelper.m_DoExportDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoExportDelegate != null) 
+                                    && sinkHelper.m_DoExportDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -185,18 +185,18 @@ namespace SolsaDex {
         /// Attaches a DoUndo handler. Each call adds one more helper, even for a handler already
         /// attached.
         /// </summary>
-        public void add_DoUndo(_DUCCDiagramEvents_DoUndoEventHandler a) {
+        public void add_DoUndo(_DUCCDiagramEvents_DoUndoEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoUndoDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoUndoDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -207,18 +207,18 @@ namespace SolsaDex {
         /// Detaches one DoUndo registration and tears down the connection only if it was the last
         /// helper overall.
         /// </summary>
-        public void remove_DoUndo(_DUCCDiagramEvents_DoUndoEventHandler a) {
+        public void remove_DoUndo(_DUCCDiagramEvents_DoUndoEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoUndoDelegate != null) 
-                                    && aHelper.m_DoUndoDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoUndoDelegate != null) 
+                                    && sinkHelper.m_DoUndoDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -238,18 +238,18 @@ namespace SolsaDex {
         /// Attaches a DoRedo handler through a newly advised helper, after Init if the connection
         /// was released.
         /// </summary>
-        public void add_DoRedo(_DUCCDiagramEvents_DoRedoEventHandler a) {
+        public void add_DoRedo(_DUCCDiagramEvents_DoRedoEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoRedoDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoRedoDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -260,18 +260,18 @@ namespace SolsaDex {
         /// Detaches the first matching DoRedo helper. An unmatched or null handler leaves
         /// everything unchanged.
         /// </summary>
-        public void remove_DoRedo(_DUCCDiagramEvents_DoRedoEventHandler a) {
+        public void remove_DoRedo(_DUCCDiagramEvents_DoRedoEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoRedoDelegate != null) 
-                                    && aHelper.m_DoRedoDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoRedoDelegate != null) 
+                                    && sinkHelper.m_DoRedoDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -290,18 +290,18 @@ namespace SolsaDex {
         /// <summary>
         /// Attaches a DoCut handler, storing its cookie so the matching remove can unadvise it.
         /// </summary>
-        public void add_DoCut(_DUCCDiagramEvents_DoCutEventHandler a) {
+        public void add_DoCut(_DUCCDiagramEvents_DoCutEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoCutDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoCutDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -309,21 +309,21 @@ namespace SolsaDex {
         }
         
         /// <summary>
-        /// Detaches one DoCut registration. With n &gt; 1 the shared connection point stays for the
+        /// Detaches one DoCut registration. With count &gt; 1 the shared connection point stays for the
         /// remaining helpers.
         /// </summary>
-        public void remove_DoCut(_DUCCDiagramEvents_DoCutEventHandler a) {
+        public void remove_DoCut(_DUCCDiagramEvents_DoCutEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoCutDelegate != null) 
-                                    && aHelper.m_DoCutDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoCutDelegate != null) 
+                                    && sinkHelper.m_DoCutDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -342,18 +342,18 @@ namespace SolsaDex {
         /// <summary>
         /// Attaches a DoCopy handler with a helper of its own, connecting lazily on first use.
         /// </summary>
-        public void add_DoCopy(_DUCCDiagramEvents_DoCopyEventHandler a) {
+        public void add_DoCopy(_DUCCDiagramEvents_DoCopyEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoCopyDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoCopyDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -364,18 +364,18 @@ namespace SolsaDex {
         /// Detaches the first helper whose DoCopy delegate equals the handler, releasing the
         /// connection when the list would be left empty.
         /// </summary>
-        public void remove_DoCopy(_DUCCDiagramEvents_DoCopyEventHandler a) {
+        public void remove_DoCopy(_DUCCDiagramEvents_DoCopyEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoCopyDelegate != null) 
-                                    && aHelper.m_DoCopyDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoCopyDelegate != null) 
+                                    && sinkHelper.m_DoCopyDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -395,18 +395,18 @@ namespace SolsaDex {
         /// Attaches a DoPaste handler. The lock covers both Init and Advise so they cannot
         /// interleave with a remove.
         /// </summary>
-        public void add_DoPaste(_DUCCDiagramEvents_DoPasteEventHandler a) {
+        public void add_DoPaste(_DUCCDiagramEvents_DoPasteEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoPasteDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoPasteDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -417,18 +417,18 @@ namespace SolsaDex {
         /// Detaches one DoPaste registration. A handler added twice still has one registration left
         /// afterwards.
         /// </summary>
-        public void remove_DoPaste(_DUCCDiagramEvents_DoPasteEventHandler a) {
+        public void remove_DoPaste(_DUCCDiagramEvents_DoPasteEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoPasteDelegate != null) 
-                                    && aHelper.m_DoPasteDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoPasteDelegate != null) 
+                                    && sinkHelper.m_DoPasteDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -448,18 +448,18 @@ namespace SolsaDex {
         /// Attaches a DoClear handler. It is kept apart from DoClearAll, which uses a separate
         /// delegate field.
         /// </summary>
-        public void add_DoClear(_DUCCDiagramEvents_DoClearEventHandler a) {
+        public void add_DoClear(_DUCCDiagramEvents_DoClearEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoClearDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoClearDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -470,18 +470,18 @@ namespace SolsaDex {
         /// Detaches one DoClear handler only. Helpers carrying a DoClearAll delegate are never
         /// matched here.
         /// </summary>
-        public void remove_DoClear(_DUCCDiagramEvents_DoClearEventHandler a) {
+        public void remove_DoClear(_DUCCDiagramEvents_DoClearEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoClearDelegate != null) 
-                                    && aHelper.m_DoClearDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoClearDelegate != null) 
+                                    && sinkHelper.m_DoClearDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -500,18 +500,18 @@ namespace SolsaDex {
         /// <summary>
         /// Attaches a DoClearAll handler through its own advised helper and cookie.
         /// </summary>
-        public void add_DoClearAll(_DUCCDiagramEvents_DoClearAllEventHandler a) {
+        public void add_DoClearAll(_DUCCDiagramEvents_DoClearAllEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoClearAllDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoClearAllDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -522,18 +522,18 @@ namespace SolsaDex {
         /// Detaches the first matching DoClearAll helper, releasing the connection point when it
         /// was the sole helper.
         /// </summary>
-        public void remove_DoClearAll(_DUCCDiagramEvents_DoClearAllEventHandler a) {
+        public void remove_DoClearAll(_DUCCDiagramEvents_DoClearAllEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoClearAllDelegate != null) 
-                                    && aHelper.m_DoClearAllDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoClearAllDelegate != null) 
+                                    && sinkHelper.m_DoClearAllDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -552,18 +552,18 @@ namespace SolsaDex {
         /// <summary>
         /// Attaches a DoSelectAll handler, calling Init first when no connection point is held.
         /// </summary>
-        public void add_DoSelectAll(_DUCCDiagramEvents_DoSelectAllEventHandler a) {
+        public void add_DoSelectAll(_DUCCDiagramEvents_DoSelectAllEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoSelectAllDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoSelectAllDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -574,18 +574,18 @@ namespace SolsaDex {
         /// Detaches one DoSelectAll registration. Does nothing when the list is null because
         /// nothing is attached.
         /// </summary>
-        public void remove_DoSelectAll(_DUCCDiagramEvents_DoSelectAllEventHandler a) {
+        public void remove_DoSelectAll(_DUCCDiagramEvents_DoSelectAllEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoSelectAllDelegate != null) 
-                                    && aHelper.m_DoSelectAllDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoSelectAllDelegate != null) 
+                                    && sinkHelper.m_DoSelectAllDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -604,18 +604,18 @@ namespace SolsaDex {
         /// <summary>
         /// Attaches a DoSetShowGrid handler with a separate helper and cookie.
         /// </summary>
-        public void add_DoSetShowGrid(_DUCCDiagramEvents_DoSetShowGridEventHandler a) {
+        public void add_DoSetShowGrid(_DUCCDiagramEvents_DoSetShowGridEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoSetShowGridDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoSetShowGridDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -626,18 +626,18 @@ namespace SolsaDex {
         /// Detaches the first helper whose DoSetShowGrid delegate equals the handler, under the
         /// same release rule as the other removes.
         /// </summary>
-        public void remove_DoSetShowGrid(_DUCCDiagramEvents_DoSetShowGridEventHandler a) {
+        public void remove_DoSetShowGrid(_DUCCDiagramEvents_DoSetShowGridEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoSetShowGridDelegate != null) 
-                                    && aHelper.m_DoSetShowGridDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoSetShowGridDelegate != null) 
+                                    && sinkHelper.m_DoSetShowGridDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -656,18 +656,18 @@ namespace SolsaDex {
         /// <summary>
         /// Attaches a DoGridPropChange handler, connecting lazily when needed.
         /// </summary>
-        public void add_DoGridPropChange(_DUCCDiagramEvents_DoGridPropChangeEventHandler a) {
+        public void add_DoGridPropChange(_DUCCDiagramEvents_DoGridPropChangeEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoGridPropChangeDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoGridPropChangeDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -678,18 +678,18 @@ namespace SolsaDex {
         /// Detaches one DoGridPropChange registration. The connection is dropped only when no
         /// helpers of any event remain.
         /// </summary>
-        public void remove_DoGridPropChange(_DUCCDiagramEvents_DoGridPropChangeEventHandler a) {
+        public void remove_DoGridPropChange(_DUCCDiagramEvents_DoGridPropChangeEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoGridPropChangeDelegate != null) 
-                                    && aHelper.m_DoGridPropChangeDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoGridPropChangeDelegate != null) 
+                                    && sinkHelper.m_DoGridPropChangeDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -709,18 +709,18 @@ namespace SolsaDex {
         /// Attaches a DoSetDesignMode handler by advising a new helper on the shared connection
         /// point.
         /// </summary>
-        public void add_DoSetDesignMode(_DUCCDiagramEvents_DoSetDesignModeEventHandler a) {
+        public void add_DoSetDesignMode(_DUCCDiagramEvents_DoSetDesignModeEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoSetDesignModeDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoSetDesignModeDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -730,18 +730,18 @@ namespace SolsaDex {
         /// <summary>
         /// Detaches the first matching DoSetDesignMode helper and unadvises it by its cookie.
         /// </summary>
-        public void remove_DoSetDesignMode(_DUCCDiagramEvents_DoSetDesignModeEventHandler a) {
+        public void remove_DoSetDesignMode(_DUCCDiagramEvents_DoSetDesignModeEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoSetDesignModeDelegate != null) 
-                                    && aHelper.m_DoSetDesignModeDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoSetDesignModeDelegate != null) 
+                                    && sinkHelper.m_DoSetDesignModeDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -760,18 +760,18 @@ namespace SolsaDex {
         /// <summary>
         /// Attaches a DoSetSnapToGrid handler. Each call advises one more helper.
         /// </summary>
-        public void add_DoSetSnapToGrid(_DUCCDiagramEvents_DoSetSnapToGridEventHandler a) {
+        public void add_DoSetSnapToGrid(_DUCCDiagramEvents_DoSetSnapToGridEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoSetSnapToGridDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoSetSnapToGridDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -782,18 +782,18 @@ namespace SolsaDex {
         /// Detaches one DoSetSnapToGrid registration, releasing the connection point and list when
         /// it was the last helper.
         /// </summary>
-        public void remove_DoSetSnapToGrid(_DUCCDiagramEvents_DoSetSnapToGridEventHandler a) {
+        public void remove_DoSetSnapToGrid(_DUCCDiagramEvents_DoSetSnapToGridEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoSetSnapToGridDelegate != null) 
-                                    && aHelper.m_DoSetSnapToGridDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoSetSnapToGridDelegate != null) 
+                                    && sinkHelper.m_DoSetSnapToGridDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -812,18 +812,18 @@ namespace SolsaDex {
         /// <summary>
         /// Attaches a DoSetGlueToHandle handler with its own helper and cookie.
         /// </summary>
-        public void add_DoSetGlueToHandle(_DUCCDiagramEvents_DoSetGlueToHandleEventHandler a) {
+        public void add_DoSetGlueToHandle(_DUCCDiagramEvents_DoSetGlueToHandleEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoSetGlueToHandleDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoSetGlueToHandleDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -834,18 +834,18 @@ namespace SolsaDex {
         /// Detaches the first helper whose DoSetGlueToHandle delegate equals the handler. Other
         /// helpers are untouched.
         /// </summary>
-        public void remove_DoSetGlueToHandle(_DUCCDiagramEvents_DoSetGlueToHandleEventHandler a) {
+        public void remove_DoSetGlueToHandle(_DUCCDiagramEvents_DoSetGlueToHandleEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoSetGlueToHandleDelegate != null) 
-                                    && aHelper.m_DoSetGlueToHandleDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoSetGlueToHandleDelegate != null) 
+                                    && sinkHelper.m_DoSetGlueToHandleDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -865,18 +865,18 @@ namespace SolsaDex {
         /// Attaches a DoSetShowPort handler, calling Init when the connection point has been
         /// released or never set.
         /// </summary>
-        public void add_DoSetShowPort(_DUCCDiagramEvents_DoSetShowPortEventHandler a) {
+        public void add_DoSetShowPort(_DUCCDiagramEvents_DoSetShowPortEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoSetShowPortDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoSetShowPortDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -887,18 +887,18 @@ namespace SolsaDex {
         /// Detaches one DoSetShowPort registration under the shared lock, dropping the connection
         /// when nothing else is advised.
         /// </summary>
-        public void remove_DoSetShowPort(_DUCCDiagramEvents_DoSetShowPortEventHandler a) {
+        public void remove_DoSetShowPort(_DUCCDiagramEvents_DoSetShowPortEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_aEventSinkHelpers != null)) {
-                    int n = m_aEventSinkHelpers.Count;
-                    for (int i = 0; (i < n); i = (i + 1)) {
-                        _DUCCDiagramEvents_SinkHelper aHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-                        if (((aHelper.m_DoSetShowPortDelegate != null) 
-                                    && aHelper.m_DoSetShowPortDelegate.Equals(a))) {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1)) {
+                        _DUCCDiagramEvents_SinkHelper sinkHelper = ((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        if (((sinkHelper.m_DoSetShowPortDelegate != null) 
+                                    && sinkHelper.m_DoSetShowPortDelegate.Equals(handler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
-                            m_ConnectionPoint.Unadvise(aHelper.m_dwCookie);
-                            if ((n > 1)) {
+                            m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            if ((count > 1)) {
                                 break;
                             }
                             Marshal.ReleaseComObject(m_ConnectionPoint);
@@ -918,18 +918,18 @@ namespace SolsaDex {
         /// Attaches a DoZoomPercent handler through a newly advised helper. Like every add here,
         /// repeated calls add repeated registrations.
         /// </summary>
-        public void add_DoZoomPercent(_DUCCDiagramEvents_DoZoomPercentEventHandler a) {
+        public void add_DoZoomPercent(_DUCCDiagramEvents_DoZoomPercentEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
                 if ((m_ConnectionPoint == null)) {
                     Init();
                 }
-                _DUCCDiagramEvents_SinkHelper aSinkHelper = new _DUCCDiagramEvents_SinkHelper();
+                _DUCCDiagramEvents_SinkHelper sinkHelper = new _DUCCDiagramEvents_SinkHelper();
                 int cookie = 0;
-                m_ConnectionPoint.Advise(aSinkHelper, out cookie);
-                aSinkHelper.m_dwCookie = cookie;
-                aSinkHelper.m_DoZoomPercentDelegate = a;
-                m_aEventSinkHelpers.Add(aSinkHelper);
+                m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                sinkHelper.m_dwCookie = cookie;
+                sinkHelper.m_DoZoomPercentDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);

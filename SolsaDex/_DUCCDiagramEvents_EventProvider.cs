@@ -12,7 +12,7 @@ namespace SolsaDex {
                 IDisposable
     {
         
-        public void remove_BeforeRemoveShape(_DUCCDiagramEvents_BeforeRemoveShapeEventHandler a)
+        public void remove_BeforeRemoveShape(_DUCCDiagramEvents_BeforeRemoveShapeEventHandler handler)
         {
             // Locking on this makes add and remove run one at a time for all events. They share
             // one list and one connection point, and the teardown below depends on the count not
@@ -25,11 +25,11 @@ namespace SolsaDex {
 				// event semantics.
 				if (m_aEventSinkHelpers != null)
 				{
-					// al is a snapshot of the count. This is safe only because the loop always
+					// count is a snapshot of the list length. This is safe only because the loop always
 					// breaks straight after a RemoveAt, so the shifted indices are never read.
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
@@ -37,24 +37,24 @@ namespace SolsaDex {
 							// only the add_ methods put items into it. Each sink has just one
 							// delegate field set, and that is why the field is checked for null
 							// before Equals.
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
 							// Delegate Equals matches on the same target and method, so a freshly
 							// built delegate for the same handler still finds its sink. Only the
 							// first match is removed. A handler added twice needs two removals,
 							// the same as a normal .NET event.
-							if (s.m_BeforeRemoveShapeDelegate != null && ((s.m_BeforeRemoveShapeDelegate.Equals(a))==true))
+							if (sinkHelper.m_BeforeRemoveShapeDelegate != null && sinkHelper.m_BeforeRemoveShapeDelegate.Equals(handler))
 							{
 								// The sink is taken out of the list before Unadvise. If Unadvise
 								// throws, the sink is already gone from the list but may still be
 								// advised. Keep this order in mind when changing the error
 								// handling.
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
-								// The count was taken before RemoveAt, so al greater than 1 means
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+								// The count was taken before RemoveAt, so count greater than 1 means
 								// other sinks remain and the shared connection point must stay
 								// open for them. Only when this was the last sink is the
 								// connection point released below.
-								if (al>1) break;
+								if (count>1) break;
 								// This is reached only when the removed sink was the only one in
 								// the list. After Unadvise, nothing is left listening, so the COM
 								// reference is dropped here rather than waiting for the finalizer
@@ -69,7 +69,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -85,7 +85,7 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'ActionDoneEventHandler'
         ///</summary>
-        public void add_ActionDone(_DUCCDiagramEvents_ActionDoneEventHandler a)
+        public void add_ActionDone(_DUCCDiagramEvents_ActionDoneEventHandler handler)
         {
             // This uses the same lock as every other add_ and remove_ method, so a subscription
             // cannot run at the same moment as a teardown that nulls the shared fields.
@@ -100,19 +100,19 @@ namespace SolsaDex {
 				// Each subscription gets its own sink object and its own Advise cookie, even when
 				// the same handler is added for several events. This is what lets one subscription
 				// be unadvised without touching the others.
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
 				// The sink is advised before the delegate is stored in it. Until the delegate
 				// field is set, the sink holds no delegate for this event.
-				m_ConnectionPoint.Advise(s,out dw);
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
 				// The cookie must be kept. Unadvise in the matching remove_ method needs exactly
 				// this value to detach this one sink.
-				s.m_dwCookie=dw;
-				s.m_ActionDoneDelegate = a;
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_ActionDoneDelegate = handler;
 				// The sink is added to the list only after Advise has returned. If Advise throws,
 				// nothing is recorded, so a later remove_ cannot find a sink that was never
 				// connected.
-				m_aEventSinkHelpers.Add(s);
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -122,31 +122,31 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_ActionDone(_DUCCDiagramEvents_ActionDoneEventHandler a)
+        public void remove_ActionDone(_DUCCDiagramEvents_ActionDoneEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-							if (s.m_ActionDoneDelegate != null && ((s.m_ActionDoneDelegate.Equals(a))==true))
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							if (sinkHelper.m_ActionDoneDelegate != null && sinkHelper.m_ActionDoneDelegate.Equals(handler))
 							{
 								// This is the same removal pattern as remove_BeforeRemoveShape.
 								// Only the first sink whose ActionDone delegate matches is
 								// unadvised.
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 								// Other sinks, for this event or for any other, still need the
 								// connection point. Only the removal of the very last sink
 								// releases it.
-								if (al>1) break;
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -154,7 +154,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -168,21 +168,21 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'BeforeDragShapeEventHandler'
         ///</summary>
-        public void add_BeforeDragShape(_DUCCDiagramEvents_BeforeDragShapeEventHandler a)
+        public void add_BeforeDragShape(_DUCCDiagramEvents_BeforeDragShapeEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
 				// The out cookie identifies this sink to the control. A value of 0 before the call
 				// is only an initial value and is always overwritten on success.
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_BeforeDragShapeDelegate = a;
-				m_aEventSinkHelpers.Add(s);
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_BeforeDragShapeDelegate = handler;
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -192,29 +192,29 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_BeforeDragShape(_DUCCDiagramEvents_BeforeDragShapeEventHandler a)
+        public void remove_BeforeDragShape(_DUCCDiagramEvents_BeforeDragShapeEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
 							// A null field means this sink belongs to a different event, so the
 							// sink is skipped without comparing.
-							if (s.m_BeforeDragShapeDelegate != null && ((s.m_BeforeDragShapeDelegate.Equals(a))==true))
+							if (sinkHelper.m_BeforeDragShapeDelegate != null && sinkHelper.m_BeforeDragShapeDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
-								// This is the same teardown rule as above. When al was 1, this
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+								// This is the same teardown rule as above. When count was 1, this
 								// sink was the last one and the connection point is released.
-								if (al>1) break;
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -222,7 +222,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -236,19 +236,19 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'BeforeShapeDropEventHandler'
         ///</summary>
-        public void add_BeforeShapeDrop(_DUCCDiagramEvents_BeforeShapeDropEventHandler a)
+        public void add_BeforeShapeDrop(_DUCCDiagramEvents_BeforeShapeDropEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_BeforeShapeDropDelegate = a;
-				m_aEventSinkHelpers.Add(s);
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_BeforeShapeDropDelegate = handler;
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -258,27 +258,27 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_BeforeShapeDrop(_DUCCDiagramEvents_BeforeShapeDropEventHandler a)
+        public void remove_BeforeShapeDrop(_DUCCDiagramEvents_BeforeShapeDropEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
 							// BeforeShapeDrop sinks are kept in the same list as every other event
 							// type, so the search may pass over sinks for unrelated events.
-							if (s.m_BeforeShapeDropDelegate != null && ((s.m_BeforeShapeDropDelegate.Equals(a))==true))
+							if (sinkHelper.m_BeforeShapeDropDelegate != null && sinkHelper.m_BeforeShapeDropDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
-								if (al>1) break;
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -286,7 +286,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -300,7 +300,7 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'BeforeDeleteShapeEventHandler'
         ///</summary>
-        public void add_BeforeDeleteShape(_DUCCDiagramEvents_BeforeDeleteShapeEventHandler a)
+        public void add_BeforeDeleteShape(_DUCCDiagramEvents_BeforeDeleteShapeEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
@@ -309,12 +309,12 @@ namespace SolsaDex {
 				// The first subscription of any kind opens the shared connection point. Later ones
 				// reuse it.
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_BeforeDeleteShapeDelegate = a;
-				m_aEventSinkHelpers.Add(s);
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_BeforeDeleteShapeDelegate = handler;
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -324,27 +324,27 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_BeforeDeleteShape(_DUCCDiagramEvents_BeforeDeleteShapeEventHandler a)
+        public void remove_BeforeDeleteShape(_DUCCDiagramEvents_BeforeDeleteShapeEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
 							// Only the first matching BeforeDeleteShape sink is removed in each
 							// call.
-							if (s.m_BeforeDeleteShapeDelegate != null && ((s.m_BeforeDeleteShapeDelegate.Equals(a))==true))
+							if (sinkHelper.m_BeforeDeleteShapeDelegate != null && sinkHelper.m_BeforeDeleteShapeDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
-								if (al>1) break;
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -352,7 +352,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -366,21 +366,21 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'BeforeChangeLinkPortEventHandler'
         ///</summary>
-        public void add_BeforeChangeLinkPort(_DUCCDiagramEvents_BeforeChangeLinkPortEventHandler a)
+        public void add_BeforeChangeLinkPort(_DUCCDiagramEvents_BeforeChangeLinkPortEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
 				// Advise connects a sink that holds only the BeforeChangeLinkPort delegate. Its
 				// other delegate fields stay null.
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_BeforeChangeLinkPortDelegate = a;
-				m_aEventSinkHelpers.Add(s);
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_BeforeChangeLinkPortDelegate = handler;
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -390,27 +390,27 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_BeforeChangeLinkPort(_DUCCDiagramEvents_BeforeChangeLinkPortEventHandler a)
+        public void remove_BeforeChangeLinkPort(_DUCCDiagramEvents_BeforeChangeLinkPortEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-							if (s.m_BeforeChangeLinkPortDelegate != null && ((s.m_BeforeChangeLinkPortDelegate.Equals(a))==true))
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							if (sinkHelper.m_BeforeChangeLinkPortDelegate != null && sinkHelper.m_BeforeChangeLinkPortDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 								// The count snapshot decides the teardown here as well, as in
 								// every other remove_ method.
-								if (al>1) break;
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -418,7 +418,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -432,19 +432,19 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'BeforeLinkAddedEventHandler'
         ///</summary>
-        public void add_BeforeLinkAdded(_DUCCDiagramEvents_BeforeLinkAddedEventHandler a)
+        public void add_BeforeLinkAdded(_DUCCDiagramEvents_BeforeLinkAddedEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_BeforeLinkAddedDelegate = a;
-				m_aEventSinkHelpers.Add(s);
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_BeforeLinkAddedDelegate = handler;
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -454,27 +454,27 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_BeforeLinkAdded(_DUCCDiagramEvents_BeforeLinkAddedEventHandler a)
+        public void remove_BeforeLinkAdded(_DUCCDiagramEvents_BeforeLinkAddedEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
 							// Removing a handler that was never added leaves both the list and the
 							// connection point as they were.
-							if (s.m_BeforeLinkAddedDelegate != null && ((s.m_BeforeLinkAddedDelegate.Equals(a))==true))
+							if (sinkHelper.m_BeforeLinkAddedDelegate != null && sinkHelper.m_BeforeLinkAddedDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
-								if (al>1) break;
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -482,7 +482,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -496,18 +496,18 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'BeforeDrawLinkEventHandler'
         ///</summary>
-        public void add_BeforeDrawLink(_DUCCDiagramEvents_BeforeDrawLinkEventHandler a)
+        public void add_BeforeDrawLink(_DUCCDiagramEvents_BeforeDrawLinkEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_BeforeDrawLinkDelegate = a;
-				m_aEventSinkHelpers.Add(s);
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_BeforeDrawLinkDelegate = handler;
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -517,27 +517,27 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_BeforeDrawLink(_DUCCDiagramEvents_BeforeDrawLinkEventHandler a)
+        public void remove_BeforeDrawLink(_DUCCDiagramEvents_BeforeDrawLinkEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
 							// The equality check follows the same rule as above: same target and
 							// same method count as a match.
-							if (s.m_BeforeDrawLinkDelegate != null && ((s.m_BeforeDrawLinkDelegate.Equals(a))==true))
+							if (sinkHelper.m_BeforeDrawLinkDelegate != null && sinkHelper.m_BeforeDrawLinkDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
-								if (al>1) break;
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -545,7 +545,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -559,19 +559,19 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'BeforeLinkCreatedEventHandler'
         ///</summary>
-        public void add_BeforeLinkCreated(_DUCCDiagramEvents_BeforeLinkCreatedEventHandler a)
+        public void add_BeforeLinkCreated(_DUCCDiagramEvents_BeforeLinkCreatedEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_BeforeLinkCreatedDelegate = a;
-				m_aEventSinkHelpers.Add(s);
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_BeforeLinkCreatedDelegate = handler;
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -581,26 +581,26 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_BeforeLinkCreated(_DUCCDiagramEvents_BeforeLinkCreatedEventHandler a)
+        public void remove_BeforeLinkCreated(_DUCCDiagramEvents_BeforeLinkCreatedEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-							if (s.m_BeforeLinkCreatedDelegate != null && ((s.m_BeforeLinkCreatedDelegate.Equals(a))==true))
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							if (sinkHelper.m_BeforeLinkCreatedDelegate != null && sinkHelper.m_BeforeLinkCreatedDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
 								// The cookie comes from the Advise call in add_BeforeLinkCreated.
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
-								if (al>1) break;
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -608,7 +608,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -622,19 +622,19 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'AllowEditingEventHandler'
         ///</summary>
-        public void add_AllowEditing(_DUCCDiagramEvents_AllowEditingEventHandler a)
+        public void add_AllowEditing(_DUCCDiagramEvents_AllowEditingEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_AllowEditingDelegate = a;
-				m_aEventSinkHelpers.Add(s);
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_AllowEditingDelegate = handler;
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -644,27 +644,27 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_AllowEditing(_DUCCDiagramEvents_AllowEditingEventHandler a)
+        public void remove_AllowEditing(_DUCCDiagramEvents_AllowEditingEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-							if (s.m_AllowEditingDelegate != null && ((s.m_AllowEditingDelegate.Equals(a))==true))
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							if (sinkHelper.m_AllowEditingDelegate != null && sinkHelper.m_AllowEditingDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 								// The last-sink check also covers sinks for other events, because
 								// there is one list for all of them.
-								if (al>1) break;
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -672,7 +672,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -686,19 +686,19 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'DocModifiedEventHandler'
         ///</summary>
-        public void add_DocModified(_DUCCDiagramEvents_DocModifiedEventHandler a)
+        public void add_DocModified(_DUCCDiagramEvents_DocModifiedEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_DocModifiedDelegate = a;
-				m_aEventSinkHelpers.Add(s);
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_DocModifiedDelegate = handler;
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -708,27 +708,27 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_DocModified(_DUCCDiagramEvents_DocModifiedEventHandler a)
+        public void remove_DocModified(_DUCCDiagramEvents_DocModifiedEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
 							// A null argument never matches, because a delegate's Equals returns
 							// false for null.
-							if (s.m_DocModifiedDelegate != null && ((s.m_DocModifiedDelegate.Equals(a))==true))
+							if (sinkHelper.m_DocModifiedDelegate != null && sinkHelper.m_DocModifiedDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
-								if (al>1) break;
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -736,7 +736,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -750,19 +750,19 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'AfterTextEnterEventHandler'
         ///</summary>
-        public void add_AfterTextEnter(_DUCCDiagramEvents_AfterTextEnterEventHandler a)
+        public void add_AfterTextEnter(_DUCCDiagramEvents_AfterTextEnterEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_AfterTextEnterDelegate = a;
-				m_aEventSinkHelpers.Add(s);
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_AfterTextEnterDelegate = handler;
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -772,26 +772,26 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_AfterTextEnter(_DUCCDiagramEvents_AfterTextEnterEventHandler a)
+        public void remove_AfterTextEnter(_DUCCDiagramEvents_AfterTextEnterEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-							if (s.m_AfterTextEnterDelegate != null && ((s.m_AfterTextEnterDelegate.Equals(a))==true))
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							if (sinkHelper.m_AfterTextEnterDelegate != null && sinkHelper.m_AfterTextEnterDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
 								// If Unadvise throws, the finally block still releases the lock.
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
-								if (al>1) break;
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -799,7 +799,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -813,19 +813,19 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'ButtonClickedEventHandler'
         ///</summary>
-        public void add_ButtonClicked(_DUCCDiagramEvents_ButtonClickedEventHandler a)
+        public void add_ButtonClicked(_DUCCDiagramEvents_ButtonClickedEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_ButtonClickedDelegate = a;
-				m_aEventSinkHelpers.Add(s);
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_ButtonClickedDelegate = handler;
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -835,27 +835,27 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_ButtonClicked(_DUCCDiagramEvents_ButtonClickedEventHandler a)
+        public void remove_ButtonClicked(_DUCCDiagramEvents_ButtonClickedEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-							if (s.m_ButtonClickedDelegate != null && ((s.m_ButtonClickedDelegate.Equals(a))==true))
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							if (sinkHelper.m_ButtonClickedDelegate != null && sinkHelper.m_ButtonClickedDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 								// If other sinks remain, the method returns with the connection
 								// point still open.
-								if (al>1) break;
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -863,7 +863,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -877,19 +877,19 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'InitLinkShapeEventHandler'
         ///</summary>
-        public void add_InitLinkShape(_DUCCDiagramEvents_InitLinkShapeEventHandler a)
+        public void add_InitLinkShape(_DUCCDiagramEvents_InitLinkShapeEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_InitLinkShapeDelegate = a;
-				m_aEventSinkHelpers.Add(s);
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_InitLinkShapeDelegate = handler;
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -899,27 +899,27 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_InitLinkShape(_DUCCDiagramEvents_InitLinkShapeEventHandler a)
+        public void remove_InitLinkShape(_DUCCDiagramEvents_InitLinkShapeEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-							if (s.m_InitLinkShapeDelegate != null && ((s.m_InitLinkShapeDelegate.Equals(a))==true))
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							if (sinkHelper.m_InitLinkShapeDelegate != null && sinkHelper.m_InitLinkShapeDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 								// Releasing and nulling happen only together with clearing the
 								// list.
-								if (al>1) break;
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -927,7 +927,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -942,19 +942,19 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'DoShowProtDlgEventHandler'
         ///</summary>
-        public void add_DoShowProtDlg(_DUCCDiagramEvents_DoShowProtDlgEventHandler a)
+        public void add_DoShowProtDlg(_DUCCDiagramEvents_DoShowProtDlgEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_DoShowProtDlgDelegate = a;
-				m_aEventSinkHelpers.Add(s);
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_DoShowProtDlgDelegate = handler;
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -964,27 +964,27 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_DoShowProtDlg(_DUCCDiagramEvents_DoShowProtDlgEventHandler a)
+        public void remove_DoShowProtDlg(_DUCCDiagramEvents_DoShowProtDlgEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-							if (s.m_DoShowProtDlgDelegate != null && ((s.m_DoShowProtDlgDelegate.Equals(a))==true))
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							if (sinkHelper.m_DoShowProtDlgDelegate != null && sinkHelper.m_DoShowProtDlgDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 								// This follows the same teardown rule as the other remove_
 								// methods.
-								if (al>1) break;
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -992,7 +992,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -1006,19 +1006,19 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'BeforeDrawToImageEventHandler'
         ///</summary>
-        public void add_BeforeDrawToImage(_DUCCDiagramEvents_BeforeDrawToImageEventHandler a)
+        public void add_BeforeDrawToImage(_DUCCDiagramEvents_BeforeDrawToImageEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_BeforeDrawToImageDelegate = a;
-				m_aEventSinkHelpers.Add(s);
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_BeforeDrawToImageDelegate = handler;
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -1028,27 +1028,27 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_BeforeDrawToImage(_DUCCDiagramEvents_BeforeDrawToImageEventHandler a)
+        public void remove_BeforeDrawToImage(_DUCCDiagramEvents_BeforeDrawToImageEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-							if (s.m_BeforeDrawToImageDelegate != null && ((s.m_BeforeDrawToImageDelegate.Equals(a))==true))
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							if (sinkHelper.m_BeforeDrawToImageDelegate != null && sinkHelper.m_BeforeDrawToImageDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 								// The count snapshot was taken before removal, so a value of 1
 								// here means the list is now empty.
-								if (al>1) break;
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -1056,7 +1056,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -1070,19 +1070,19 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'BeforeDoubleClickOnShapeEventHandler'
         ///</summary>
-        public void add_BeforeDoubleClickOnShape(_DUCCDiagramEvents_BeforeDoubleClickOnShapeEventHandler a)
+        public void add_BeforeDoubleClickOnShape(_DUCCDiagramEvents_BeforeDoubleClickOnShapeEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_BeforeDoubleClickOnShapeDelegate = a;
-				m_aEventSinkHelpers.Add(s);
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_BeforeDoubleClickOnShapeDelegate = handler;
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -1092,27 +1092,27 @@ namespace SolsaDex {
             }
         }
         
-        public void remove_BeforeDoubleClickOnShape(_DUCCDiagramEvents_BeforeDoubleClickOnShapeEventHandler a)
+        public void remove_BeforeDoubleClickOnShape(_DUCCDiagramEvents_BeforeDoubleClickOnShapeEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-							if (s.m_BeforeDoubleClickOnShapeDelegate != null && ((s.m_BeforeDoubleClickOnShapeDelegate.Equals(a))==true))
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							if (sinkHelper.m_BeforeDoubleClickOnShapeDelegate != null && sinkHelper.m_BeforeDoubleClickOnShapeDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 								// The shared connection point stays open while any other
 								// subscription remains.
-								if (al>1) break;
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -1120,7 +1120,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
@@ -1134,7 +1134,7 @@ namespace SolsaDex {
         /// <summary>
         ///Add/Remove for event type 'OnSwitchOpenEventHandler'
         ///</summary>
-        public void add_OnSwitchOpen(_DUCCDiagramEvents_OnSwitchOpenEventHandler a)
+        public void add_OnSwitchOpen(_DUCCDiagramEvents_OnSwitchOpenEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
@@ -1142,14 +1142,14 @@ namespace SolsaDex {
 
 				// If an earlier teardown released the connection point, it is opened again here.
 				if (m_ConnectionPoint==null) Init();
-				_DUCCDiagramEvents_SinkHelper s=new _DUCCDiagramEvents_SinkHelper();
-				int dw=0;
-				m_ConnectionPoint.Advise(s,out dw);
-				s.m_dwCookie=dw;
-				s.m_OnSwitchOpenDelegate = a;
+				_DUCCDiagramEvents_SinkHelper sinkHelper=new _DUCCDiagramEvents_SinkHelper();
+				int cookie=0;
+				m_ConnectionPoint.Advise(sinkHelper,out cookie);
+				sinkHelper.m_dwCookie=cookie;
+				sinkHelper.m_OnSwitchOpenDelegate = handler;
 				// Adding the sink to the list is the last step, so a failed Advise leaves the list
 				// unchanged.
-				m_aEventSinkHelpers.Add(s);
+				m_aEventSinkHelpers.Add(sinkHelper);
 
 
             }
@@ -1159,25 +1159,25 @@ namespace SolsaDex {
             }
         }
 
-        public void remove_OnSwitchOpen(_DUCCDiagramEvents_OnSwitchOpenEventHandler a)
+        public void remove_OnSwitchOpen(_DUCCDiagramEvents_OnSwitchOpenEventHandler handler)
         {
             System.Threading.Monitor.Enter(this);
             try
             {
 				if (m_aEventSinkHelpers != null)
 				{
-					int al=m_aEventSinkHelpers.Count;
+					int count=m_aEventSinkHelpers.Count;
 					int i=0;
-					if (0<al)
+					if (0<count)
 					{
 						do
 						{
-							_DUCCDiagramEvents_SinkHelper s=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
-							if (s.m_OnSwitchOpenDelegate != null && ((s.m_OnSwitchOpenDelegate.Equals(a))==true))
+							_DUCCDiagramEvents_SinkHelper sinkHelper=((_DUCCDiagramEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+							if (sinkHelper.m_OnSwitchOpenDelegate != null && sinkHelper.m_OnSwitchOpenDelegate.Equals(handler))
 							{
 								m_aEventSinkHelpers.RemoveAt(i);
-								m_ConnectionPoint.Unadvise(s.m_dwCookie);
-								if (al>1) break;
+								m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+								if (count>1) break;
 								Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint=null;
 								m_aEventSinkHelpers=null;
@@ -1185,7 +1185,7 @@ namespace SolsaDex {
 							}
 							i++;
 						}
-						while (i<al);
+						while (i<count);
 					}
 				}
 
