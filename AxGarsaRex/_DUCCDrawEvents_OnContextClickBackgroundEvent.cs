@@ -1,5 +1,3 @@
-using System;
-
 namespace AxGarsaRex
 {
     /// <summary>
@@ -7,13 +5,13 @@ namespace AxGarsaRex
     /// </summary>
     public class _DUCCDrawEvents_OnContextClickBackgroundEvent
     {
-        public System.Int32 x;
-        public System.Int32 y;
+        public int x;
+        public int y;
 
         /// <summary>
         /// Stores both coordinates unchanged; no range checks.
         /// </summary>
-        public _DUCCDrawEvents_OnContextClickBackgroundEvent(Int32 x, Int32 y)
+        public _DUCCDrawEvents_OnContextClickBackgroundEvent(int x, int y)
         {
             this.x = x;
             this.y = y;

@@ -1,5 +1,3 @@
-using AxUCCSIMPLELib;
-
 namespace AxUCCSIMPLELib
 {
     public class _DUCCSIMPLEEvents_OnContextClickBackgroundEvent
